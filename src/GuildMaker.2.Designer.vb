@@ -1,0 +1,4 @@
+Partial Class GuildMaker
+    Inherits System.Windows.Forms.Form
+
+End Class
