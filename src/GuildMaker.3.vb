@@ -580,16 +580,16 @@ Partial Public Class GuildMaker
             DatabaseContext.Reader = DatabaseContext.Command.ExecuteReader()
             While DatabaseContext.Reader.Read()
                 If DatabaseContext.Reader("G_Status") = 128 Then
-                    GL1.Select()
+                    GL1.Checked = True
                 End If
                 If DatabaseContext.Reader("G_Status") = 64 Then
-                    GL2.Select()
+                    GL2.Checked = True
                 End If
                 If DatabaseContext.Reader("G_Status") = 32 Then
-                    GL3.Select()
+                    GL3.Checked = True
                 End If
                 If DatabaseContext.Reader("G_Status") = 0 Then
-                    GL4.Select()
+                    GL4.Checked = True
                 End If
             End While
             DatabaseContext.Reader.Close()
