@@ -6,7 +6,6 @@ Imports MuMaker
 ''' its sample guilds: Lobos (Arkon 128, Belia 64, Ciro 0; ally Halcon, rival Sombra), Halcon (Dana
 ''' 128, Elric 32) and Sombra (Fenna 128).
 ''' </summary>
-<Collection("Database")>
 Public Class DatabaseJobTests
     Implements IDisposable
 
