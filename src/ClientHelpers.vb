@@ -1,5 +1,4 @@
 Imports System.Data.SqlClient
-Imports System.IO
 
 Module ClientHelpers
     ''' <summary>
@@ -7,7 +6,7 @@ Module ClientHelpers
     ''' window's title line; where none is set, the window's texts stay as they are.
     ''' </summary>
     Public Sub CargarTextoPersonalizado()
-        Dim Texto As String = IniFile.ReadIniFile(Path.Combine(My.Application.Info.DirectoryPath, "Config.ini"), "Config", "TextoPersonalizado", "")
+        Dim Texto As String = IniFile.ReadIniFile(IniFile.ArchivoConfig(), "Config", "TextoPersonalizado", "")
         If Texto <> "" Then GuildMaker.DefInstance.Titulo.Text = Texto
     End Sub
 

@@ -39,10 +39,17 @@ Module IniFile
     End Function
 
     ''' <summary>
+    ''' Config.ini beside the program.
+    ''' </summary>
+    Public Function ArchivoConfig() As String
+        Return Path.Combine(My.Application.Info.DirectoryPath, "Config.ini")
+    End Function
+
+    ''' <summary>
     ''' Loads the database settings (server, database, user, password) from Config.ini beside the program.
     ''' </summary>
     Public Sub IniciarDefaultOptions()
-        Dim Config As String = Path.Combine(My.Application.Info.DirectoryPath, "Config.ini")
+        Dim Config As String = ArchivoConfig()
         Servidor = ReadIniFile(Config, "Config", "Server", "")
         BaseDatos = ReadIniFile(Config, "Config", "Database", "")
         Usuario = ReadIniFile(Config, "Config", "User", "")

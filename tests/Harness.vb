@@ -1,7 +1,6 @@
 Imports System.Data.SqlClient
 Imports System.IO
 Imports System.Reflection
-Imports System.Text.RegularExpressions
 Imports MuMaker
 
 ''' <summary>
@@ -24,10 +23,8 @@ Module Harness
             Server = New SqlServerStandIn.TdsServer(CInt(IniFile.Servidor.Split(","c)(1)), Db,
                 Schemas.Select(Function(F) Path.Combine(Here, F)))
         End If
-        For Each Schema As String In Schemas
-            For Each Batch As String In Regex.Split(File.ReadAllText(Path.Combine(Here, Schema)), "^\s*GO\s*$", RegexOptions.Multiline).Where(Function(B) B.Contains("CREATE PROCEDURE"))
-                Sql(Batch)
-            Next
+        For Each Batch As String In Schemas.SelectMany(Function(F) SqlServerStandIn.TdsServer.SchemaBatches(Path.Combine(Here, F))).Where(Function(B) B.Contains("CREATE PROCEDURE"))
+            Sql(Batch)
         Next
         Sql("DELETE FROM Guild; DELETE FROM GuildMember; DELETE FROM Character; DELETE FROM MMK_GuildMark;" & File.ReadAllText(Path.Combine(Here, "sample-data.sql")))
     End Sub
