@@ -194,7 +194,6 @@ Partial Class GuildMaker
         '
         Me.Personajes.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Personajes.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.Personajes.ItemHeight = 13
         Me.Personajes.Location = New System.Drawing.Point(187, 50)
         Me.Personajes.Name = "Personajes"
         Me.Personajes.Size = New System.Drawing.Size(179, 21)
@@ -205,7 +204,6 @@ Partial Class GuildMaker
         '
         Me.Guilds.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Guilds.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.Guilds.ItemHeight = 13
         Me.Guilds.Location = New System.Drawing.Point(9, 50)
         Me.Guilds.Name = "Guilds"
         Me.Guilds.Size = New System.Drawing.Size(179, 21)
@@ -1068,6 +1066,7 @@ Partial Class GuildMaker
         '
         'Integrantes
         '
+        Me.Integrantes.BackColor = System.Drawing.SystemColors.Window
         Me.Integrantes.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Integrantes.Enabled = False
         Me.Integrantes.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
@@ -1965,7 +1964,6 @@ Partial Class GuildMaker
         '
         Me.MasterGuild.Cursor = System.Windows.Forms.Cursors.Hand
         Me.MasterGuild.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.MasterGuild.ItemHeight = 13
         Me.MasterGuild.Location = New System.Drawing.Point(10, 339)
         Me.MasterGuild.Name = "MasterGuild"
         Me.MasterGuild.Size = New System.Drawing.Size(142, 21)
@@ -1996,6 +1994,7 @@ Partial Class GuildMaker
         '
         'GuildsEnemy
         '
+        Me.GuildsEnemy.BackColor = System.Drawing.SystemColors.Window
         Me.GuildsEnemy.Cursor = System.Windows.Forms.Cursors.Hand
         Me.GuildsEnemy.Enabled = False
         Me.GuildsEnemy.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
@@ -2007,6 +2006,7 @@ Partial Class GuildMaker
         '
         'GuildsFriend
         '
+        Me.GuildsFriend.BackColor = System.Drawing.SystemColors.Window
         Me.GuildsFriend.Cursor = System.Windows.Forms.Cursors.Hand
         Me.GuildsFriend.Enabled = False
         Me.GuildsFriend.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
