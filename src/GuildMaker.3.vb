@@ -676,6 +676,7 @@ Partial Public Class GuildMaker
         Catch ex As Exception
             GM43 = GM43 - 1
             MsgBox(ex.Message)
+            DatabaseGate.DesconexionSql()
             Exit Sub
         End Try
 
@@ -805,12 +806,13 @@ Partial Public Class GuildMaker
                     DatabaseContext.Command.CommandText = "UPDATE GuildMember SET G_Status=128 WHERE Name = @name"
                     DatabaseContext.Command.Parameters.Clear()
                     DatabaseContext.Command.Parameters.AddWithValue("@name", MasterGuild.Text)
-                    ' Any failure in creating the guild or setting the master leaves the method
-                    ' before the marks are written.
+                    ' Any failure in creating the guild or setting the master closes the connection
+                    ' and leaves the method before the marks are written.
                     DatabaseContext.Command.ExecuteReader()
                     GM37 = GM37 + 1
                 Catch ex As Exception
                     MsgBox(ex.Message)
+                    DatabaseGate.DesconexionSql()
                     Exit Sub
                 End Try
                 DatabaseGate.DesconexionSql()

@@ -38,8 +38,9 @@ Partial Public Class GuildMaker
                 cmd.Dispose()
             Catch ex As Exception
                 MsgBox(ex.Message)
-                ' Returning here skips SqlConnection6, ResetMK and CargarGuilds. After a failed
-                ' delete the form keeps showing the old data.
+                ' Returning here skips ResetMK and CargarGuilds. After a failed delete the form
+                ' keeps showing the old data.
+                DatabaseGate.SqlConnection6()
                 Exit Sub
             End Try
 

@@ -104,6 +104,16 @@ Public Class DatabaseJobTests
         Assert.Contains("MMK_GuildMaker", Texts(0))
         Assert.Equal("!! MARK ERROR !!", Texts(1))
         Assert.Equal("Otra", Sql("SELECT G_Notice FROM Guild WHERE G_Name = 'Halcon'"))
+
+        ' The server refuses the notice and score: only that error shows, and the connection is closed.
+        Sql("CREATE TRIGGER Refuse BEFORE UPDATE OF G_Notice ON Guild BEGIN SELECT RAISE(ABORT, 'Refused'); END")
+        Try
+            Texts = Answer(Sub() Window.Aplicar.PerformClick())
+        Finally
+            Sql("DROP TRIGGER Refuse")
+        End Try
+        Assert.Contains("Refused", Texts.Single())
+        Assert.Equal(Data.ConnectionState.Closed, DatabaseContext.Connection.State)
     End Sub
 
     <Fact>
@@ -128,6 +138,10 @@ Public Class DatabaseJobTests
         Assert.Equal({"Guild Name Already Exist" & vbLf & "Use Other Guild Name"}, Answer(Sub() Window.CreateGuild.PerformClick()))
         Window.GuildName.Text = ""
         Assert.Equal({"!!NEED ONE GUILD NAME!!"}, Answer(Sub() Window.CreateGuild.PerformClick()))
+        Sql("DELETE FROM StandInProcedure WHERE Name = 'WZ_GuildCreate'")
+        Window.GuildName.Text = "Nueva"
+        Assert.Contains("WZ_GuildCreate", Answer(Sub() Window.CreateGuild.PerformClick()).Single())
+        Assert.Equal(Data.ConnectionState.Closed, DatabaseContext.Connection.State)
         Assert.Equal(3L, CLng(Sql("SELECT COUNT(*) FROM Guild")))
         Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM GuildMember WHERE Name = 'Goran'")))
     End Sub
@@ -143,6 +157,11 @@ Public Class DatabaseJobTests
         Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM Guild WHERE G_Name = 'Lobos'")))
         Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM GuildMember WHERE G_Name = 'Lobos'")))
         Assert.Equal({"Halcon", "Sombra"}, Window.Guilds.Items.Cast(Of String))
+
+        Sql("DELETE FROM StandInProcedure WHERE Name = 'WZ_SetGuildDelete'")
+        ShowGuild("Halcon")
+        Assert.Contains("WZ_SetGuildDelete", Answer(Sub() Window.BorrarGuild.PerformClick(), DialogResult.Yes).Last())
+        Assert.Equal(Data.ConnectionState.Closed, DatabaseContext.sqlConnection1.State)
     End Sub
 
     <Fact>
