@@ -100,9 +100,11 @@ Partial Public Class GuildMaker
 
     ''' <summary>
     ''' Writes G_Status 128 for the member selected in Integrantes. CheckedChanged fires when the
-    ''' control is cleared as well as when it is set, so clearing GL1 also writes 128.
+    ''' control is cleared as well as when it is set; clearing GL1 writes nothing.
     ''' </summary>
     Private Sub GL1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GL1.CheckedChanged
+
+        If Not GL1.Checked Then Exit Sub
 
         Try
 
@@ -131,9 +133,12 @@ Partial Public Class GuildMaker
     End Sub
 
     ''' <summary>
-    ''' Same as GL1, but writes G_Status 64. It fires on both setting and clearing GL2.
+    ''' Same as GL1, but writes G_Status 64. It fires on both setting and clearing GL2, and writes
+    ''' only on setting.
     ''' </summary>
     Private Sub GL2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GL2.CheckedChanged
+
+        If Not GL2.Checked Then Exit Sub
 
         Try
 
@@ -157,9 +162,12 @@ Partial Public Class GuildMaker
     End Sub
 
     ''' <summary>
-    ''' Same as GL1, but writes G_Status 32. It fires on both setting and clearing GL3.
+    ''' Same as GL1, but writes G_Status 32. It fires on both setting and clearing GL3, and writes
+    ''' only on setting.
     ''' </summary>
     Private Sub GL3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GL3.CheckedChanged
+
+        If Not GL3.Checked Then Exit Sub
 
         Try
 
@@ -183,9 +191,12 @@ Partial Public Class GuildMaker
     End Sub
 
     ''' <summary>
-    ''' Same as GL1, but writes G_Status 0. It fires on both setting and clearing GL4.
+    ''' Same as GL1, but writes G_Status 0. It fires on both setting and clearing GL4, and writes
+    ''' only on setting.
     ''' </summary>
     Private Sub GL4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GL4.CheckedChanged
+
+        If Not GL4.Checked Then Exit Sub
 
         Try
 

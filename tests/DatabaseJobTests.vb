@@ -76,6 +76,11 @@ Public Class DatabaseJobTests
         Window.GL3.PerformClick()
         Assert.Equal(32L, CLng(Sql("SELECT G_Status FROM GuildMember WHERE Name = 'Ciro'")))
         Assert.Equal(64L, CLng(Sql("SELECT G_Status FROM GuildMember WHERE Name = 'Belia'")))
+
+        ' The game lowers Ciro meanwhile; the lists' reload after a save clears GL3 and writes nothing.
+        Sql("UPDATE GuildMember SET G_Status = 0 WHERE Name = 'Ciro'")
+        Answer(Sub() Window.Aplicar.PerformClick())
+        Assert.Equal(0L, CLng(Sql("SELECT G_Status FROM GuildMember WHERE Name = 'Ciro'")))
     End Sub
     <Fact>
     Public Sub AplicarWritesNoticeScoreAllyRivalAndEmblem()
