@@ -821,7 +821,7 @@ Partial Public Class GuildMaker
                     DatabaseGate.ConexionSql()
                     DatabaseContext.Connection.Open()
                     ' Marks are written only after the guild exists, under the name typed in
-                    ' GuildName.
+                    ' GuildName, cut to 8 characters as the guild was created.
                     ClientHelpers.ConvertirMARCS(MARCK(1))
                     Try
 
@@ -830,7 +830,7 @@ Partial Public Class GuildMaker
                             .CommandType = CommandType.StoredProcedure
                         }
 
-                        cmd1.Parameters.Add(New SqlClient.SqlParameter("@Name", SqlDbType.VarChar, 10)).Direction = ParameterDirection.Input
+                        cmd1.Parameters.Add(New SqlClient.SqlParameter("@Name", SqlDbType.VarChar, 8)).Direction = ParameterDirection.Input
                         cmd1.Parameters("@Name").Value = GuildName.Text
 
                         cmd1.ExecuteNonQuery()

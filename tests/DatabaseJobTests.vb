@@ -134,6 +134,13 @@ Public Class DatabaseJobTests
         Assert.Equal(128L, CLng(Sql("SELECT G_Status FROM GuildMember WHERE Name = 'Goran' AND G_Name = 'Nueva'")))
         Assert.Equal("5" & New String("0"c, 62) & "5", Sql("SELECT hex(G_Mark) FROM Guild WHERE G_Name = 'Nueva'"))
         Assert.Contains("Nueva", Window.Guilds.Items.Cast(Of String))
+
+        ' A longer name is created cut to 8 characters, and the emblem goes to that guild.
+        Window.GuildName.Text = "Guerreros"
+        Window.MasterGuild.SelectedItem = "Elric"
+        Raise(Window.CL1, "OnClick", EventArgs.Empty)
+        Assert.Equal({"!! ALL OK !!"}, Answer(Sub() Window.CreateGuild.PerformClick()))
+        Assert.Equal("5" & New String("0"c, 63), Sql("SELECT hex(G_Mark) FROM Guild WHERE G_Name = 'Guerrero'"))
     End Sub
 
     <Fact>
