@@ -137,182 +137,182 @@ Partial Public Class GuildMaker
                     MK4.BackColor = Colorset
                     MK4.Tag = Conversion
                 Case 5
-                    GuildLabel5.BackColor = Colorset
-                    GuildLabel5.Tag = Conversion
+                    MK5.BackColor = Colorset
+                    MK5.Tag = Conversion
                 Case 6
-                    GuildLabel6.BackColor = Colorset
-                    GuildLabel6.Tag = Conversion
+                    MK6.BackColor = Colorset
+                    MK6.Tag = Conversion
                 Case 7
-                    GuildLabel7.BackColor = Colorset
-                    GuildLabel7.Tag = Conversion
+                    MK7.BackColor = Colorset
+                    MK7.Tag = Conversion
                 Case 8
                     MK8.BackColor = Colorset
                     MK8.Tag = Conversion
                 Case 9
-                    GuildLabel9.BackColor = Colorset
-                    GuildLabel9.Tag = Conversion
+                    MK9.BackColor = Colorset
+                    MK9.Tag = Conversion
                 Case 10
-                    GuildLabel10.BackColor = Colorset
-                    GuildLabel10.Tag = Conversion
+                    MK10.BackColor = Colorset
+                    MK10.Tag = Conversion
                 Case 11
-                    GuildLabel11.BackColor = Colorset
-                    GuildLabel11.Tag = Conversion
+                    MK11.BackColor = Colorset
+                    MK11.Tag = Conversion
                 Case 12
-                    GuildLabel12.BackColor = Colorset
-                    GuildLabel12.Tag = Conversion
+                    MK12.BackColor = Colorset
+                    MK12.Tag = Conversion
                 Case 13
-                    GuildLabel13.BackColor = Colorset
-                    GuildLabel13.Tag = Conversion
+                    MK13.BackColor = Colorset
+                    MK13.Tag = Conversion
                 Case 14
-                    GuildLabel14.BackColor = Colorset
-                    GuildLabel14.Tag = Conversion
+                    MK14.BackColor = Colorset
+                    MK14.Tag = Conversion
                 Case 15
-                    GuildLabel15.BackColor = Colorset
-                    GuildLabel15.Tag = Conversion
+                    MK15.BackColor = Colorset
+                    MK15.Tag = Conversion
                 Case 16
                     MK16.BackColor = Colorset
                     MK16.Tag = Conversion
                 Case 17
-                    GuildLabel17.BackColor = Colorset
-                    GuildLabel17.Tag = Conversion
+                    MK17.BackColor = Colorset
+                    MK17.Tag = Conversion
                 Case 18
-                    GuildLabel18.BackColor = Colorset
-                    GuildLabel18.Tag = Conversion
+                    MK18.BackColor = Colorset
+                    MK18.Tag = Conversion
                 Case 19
-                    GuildLabel19.BackColor = Colorset
-                    GuildLabel19.Tag = Conversion
+                    MK19.BackColor = Colorset
+                    MK19.Tag = Conversion
                 Case 20
-                    GuildLabel20.BackColor = Colorset
-                    GuildLabel20.Tag = Conversion
+                    MK20.BackColor = Colorset
+                    MK20.Tag = Conversion
                 Case 21
-                    GuildLabel21.BackColor = Colorset
-                    GuildLabel21.Tag = Conversion
+                    MK21.BackColor = Colorset
+                    MK21.Tag = Conversion
                 Case 22
-                    GuildLabel22.BackColor = Colorset
-                    GuildLabel22.Tag = Conversion
+                    MK22.BackColor = Colorset
+                    MK22.Tag = Conversion
                 Case 23
-                    GuildLabel23.BackColor = Colorset
-                    GuildLabel23.Tag = Conversion
+                    MK23.BackColor = Colorset
+                    MK23.Tag = Conversion
                 Case 24
                     MK24.BackColor = Colorset
                     MK24.Tag = Conversion
                 Case 25
-                    GuildLabel25.BackColor = Colorset
-                    GuildLabel25.Tag = Conversion
+                    MK25.BackColor = Colorset
+                    MK25.Tag = Conversion
                 Case 26
-                    GuildLabel26.BackColor = Colorset
-                    GuildLabel26.Tag = Conversion
+                    MK26.BackColor = Colorset
+                    MK26.Tag = Conversion
                 Case 27
-                    GuildLabel27.BackColor = Colorset
-                    GuildLabel27.Tag = Conversion
+                    MK27.BackColor = Colorset
+                    MK27.Tag = Conversion
                 Case 28
-                    GuildLabel28.BackColor = Colorset
-                    GuildLabel28.Tag = Conversion
+                    MK28.BackColor = Colorset
+                    MK28.Tag = Conversion
                 Case 29
-                    GuildLabel29.BackColor = Colorset
-                    GuildLabel29.Tag = Conversion
+                    MK29.BackColor = Colorset
+                    MK29.Tag = Conversion
                 Case 30
-                    GuildLabel30.BackColor = Colorset
-                    GuildLabel30.Tag = Conversion
+                    MK30.BackColor = Colorset
+                    MK30.Tag = Conversion
                 Case 31
-                    GuildLabel31.BackColor = Colorset
-                    GuildLabel31.Tag = Conversion
+                    MK31.BackColor = Colorset
+                    MK31.Tag = Conversion
                 Case 32
                     MK32.BackColor = Colorset
                     MK32.Tag = Conversion
                 Case 33
-                    GuildLabel33.BackColor = Colorset
-                    GuildLabel33.Tag = Conversion
+                    MK33.BackColor = Colorset
+                    MK33.Tag = Conversion
                 Case 34
-                    GuildLabel34.BackColor = Colorset
-                    GuildLabel34.Tag = Conversion
+                    MK34.BackColor = Colorset
+                    MK34.Tag = Conversion
                 Case 35
-                    GuildLabel35.BackColor = Colorset
-                    GuildLabel35.Tag = Conversion
+                    MK35.BackColor = Colorset
+                    MK35.Tag = Conversion
                 Case 36
-                    GuildLabel36.BackColor = Colorset
-                    GuildLabel36.Tag = Conversion
+                    MK36.BackColor = Colorset
+                    MK36.Tag = Conversion
                 Case 37
-                    GuildLabel37.BackColor = Colorset
-                    GuildLabel37.Tag = Conversion
+                    MK37.BackColor = Colorset
+                    MK37.Tag = Conversion
                 Case 38
-                    GuildLabel38.BackColor = Colorset
-                    GuildLabel38.Tag = Conversion
+                    MK38.BackColor = Colorset
+                    MK38.Tag = Conversion
                 Case 39
-                    GuildLabel39.BackColor = Colorset
-                    GuildLabel39.Tag = Conversion
+                    MK39.BackColor = Colorset
+                    MK39.Tag = Conversion
                 Case 40
                     MK40.BackColor = Colorset
                     MK40.Tag = Conversion
                 Case 41
-                    GuildLabel41.BackColor = Colorset
-                    GuildLabel41.Tag = Conversion
+                    MK41.BackColor = Colorset
+                    MK41.Tag = Conversion
                 Case 42
-                    GuildLabel42.BackColor = Colorset
-                    GuildLabel42.Tag = Conversion
+                    MK42.BackColor = Colorset
+                    MK42.Tag = Conversion
                 Case 43
-                    GuildLabel43.BackColor = Colorset
-                    GuildLabel43.Tag = Conversion
+                    MK43.BackColor = Colorset
+                    MK43.Tag = Conversion
                 Case 44
-                    GuildLabel44.BackColor = Colorset
-                    GuildLabel44.Tag = Conversion
+                    MK44.BackColor = Colorset
+                    MK44.Tag = Conversion
                 Case 45
-                    GuildLabel45.BackColor = Colorset
-                    GuildLabel45.Tag = Conversion
+                    MK45.BackColor = Colorset
+                    MK45.Tag = Conversion
                 Case 46
-                    GuildLabel46.BackColor = Colorset
-                    GuildLabel46.Tag = Conversion
+                    MK46.BackColor = Colorset
+                    MK46.Tag = Conversion
                 Case 47
-                    GuildLabel47.BackColor = Colorset
-                    GuildLabel47.Tag = Conversion
+                    MK47.BackColor = Colorset
+                    MK47.Tag = Conversion
                 Case 48
                     MK48.BackColor = Colorset
                     MK48.Tag = Conversion
                 Case 49
-                    GuildLabel49.BackColor = Colorset
-                    GuildLabel49.Tag = Conversion
+                    MK49.BackColor = Colorset
+                    MK49.Tag = Conversion
                 Case 50
-                    GuildLabel50.BackColor = Colorset
-                    GuildLabel50.Tag = Conversion
+                    MK50.BackColor = Colorset
+                    MK50.Tag = Conversion
                 Case 51
-                    GuildLabel51.BackColor = Colorset
-                    GuildLabel51.Tag = Conversion
+                    MK51.BackColor = Colorset
+                    MK51.Tag = Conversion
                 Case 52
-                    GuildLabel52.BackColor = Colorset
-                    GuildLabel52.Tag = Conversion
+                    MK52.BackColor = Colorset
+                    MK52.Tag = Conversion
                 Case 53
-                    GuildLabel53.BackColor = Colorset
-                    GuildLabel53.Tag = Conversion
+                    MK53.BackColor = Colorset
+                    MK53.Tag = Conversion
                 Case 54
-                    GuildLabel54.BackColor = Colorset
-                    GuildLabel54.Tag = Conversion
+                    MK54.BackColor = Colorset
+                    MK54.Tag = Conversion
                 Case 55
-                    GuildLabel55.BackColor = Colorset
-                    GuildLabel55.Tag = Conversion
+                    MK55.BackColor = Colorset
+                    MK55.Tag = Conversion
                 Case 56
                     MK56.BackColor = Colorset
                     MK56.Tag = Conversion
                 Case 57
-                    GuildLabel57.BackColor = Colorset
-                    GuildLabel57.Tag = Conversion
+                    MK57.BackColor = Colorset
+                    MK57.Tag = Conversion
                 Case 58
-                    GuildLabel58.BackColor = Colorset
-                    GuildLabel58.Tag = Conversion
+                    MK58.BackColor = Colorset
+                    MK58.Tag = Conversion
                 Case 59
-                    GuildLabel59.BackColor = Colorset
-                    GuildLabel59.Tag = Conversion
+                    MK59.BackColor = Colorset
+                    MK59.Tag = Conversion
                 Case 60
-                    GuildLabel60.BackColor = Colorset
-                    GuildLabel60.Tag = Conversion
+                    MK60.BackColor = Colorset
+                    MK60.Tag = Conversion
                 Case 61
-                    GuildLabel61.BackColor = Colorset
-                    GuildLabel61.Tag = Conversion
+                    MK61.BackColor = Colorset
+                    MK61.Tag = Conversion
                 Case 62
-                    GuildLabel62.BackColor = Colorset
-                    GuildLabel62.Tag = Conversion
+                    MK62.BackColor = Colorset
+                    MK62.Tag = Conversion
                 Case 63
-                    GuildLabel63.BackColor = Colorset
-                    GuildLabel63.Tag = Conversion
+                    MK63.BackColor = Colorset
+                    MK63.Tag = Conversion
                 Case 64
                     MK64.BackColor = Colorset
                     MK64.Tag = Conversion
@@ -323,15 +323,15 @@ Partial Public Class GuildMaker
 
     ''' <summary>
     ''' Builds the emblem string as "0x" plus one code per cell, in the same cell order that MARCKA
-    ''' reads. Valor 0 reads the emblem cells and Valor 1 reads the CL/PaletteSlot cells. Any other
+    ''' reads. Valor 0 reads the MK cells and Valor 1 reads the CL cells. Any other
     ''' value returns "0x" followed by 64 zeros.
     ''' </summary>
     Function MARCK(ByVal Valor)
         Dim Colortone As String = "0x0000000000000000000000000000000000000000000000000000000000000000"
         ' An unset Tag adds nothing to the string, which shortens the result below the usual 66
         ' characters.
-        If Valor = 0 Then Colortone = "0x" & MK1.Tag & MK2.Tag & MK3.Tag & MK4.Tag & GuildLabel5.Tag & GuildLabel6.Tag & GuildLabel7.Tag & MK8.Tag & GuildLabel9.Tag & GuildLabel10.Tag & GuildLabel11.Tag & GuildLabel12.Tag & GuildLabel13.Tag & GuildLabel14.Tag & GuildLabel15.Tag & MK16.Tag & GuildLabel17.Tag & GuildLabel18.Tag & GuildLabel19.Tag & GuildLabel20.Tag & GuildLabel21.Tag & GuildLabel22.Tag & GuildLabel23.Tag & MK24.Tag & GuildLabel25.Tag & GuildLabel26.Tag & GuildLabel27.Tag & GuildLabel28.Tag & GuildLabel29.Tag & GuildLabel30.Tag & GuildLabel31.Tag & MK32.Tag & GuildLabel33.Tag & GuildLabel34.Tag & GuildLabel35.Tag & GuildLabel36.Tag & GuildLabel37.Tag & GuildLabel38.Tag & GuildLabel39.Tag & MK40.Tag & GuildLabel41.Tag & GuildLabel42.Tag & GuildLabel43.Tag & GuildLabel44.Tag & GuildLabel45.Tag & GuildLabel46.Tag & GuildLabel47.Tag & MK48.Tag & GuildLabel49.Tag & GuildLabel50.Tag & GuildLabel51.Tag & GuildLabel52.Tag & GuildLabel53.Tag & GuildLabel54.Tag & GuildLabel55.Tag & MK56.Tag & GuildLabel57.Tag & GuildLabel58.Tag & GuildLabel59.Tag & GuildLabel60.Tag & GuildLabel61.Tag & GuildLabel62.Tag & GuildLabel63.Tag & MK64.Tag
-        If Valor = 1 Then Colortone = "0x" & CL1.Tag & CL2.Tag & CL3.Tag & CL4.Tag & CL5.Tag & CL6.Tag & CL7.Tag & CL8.Tag & CL9.Tag & CL10.Tag & CL11.Tag & CL12.Tag & CL13.Tag & CL14.Tag & PaletteSlot15.Tag & CL16.Tag & PaletteSlot17.Tag & PaletteSlot18.Tag & PaletteSlot19.Tag & PaletteSlot20.Tag & PaletteSlot21.Tag & PaletteSlot22.Tag & PaletteSlot23.Tag & CL24.Tag & PaletteSlot25.Tag & PaletteSlot26.Tag & PaletteSlot27.Tag & PaletteSlot28.Tag & PaletteSlot29.Tag & PaletteSlot30.Tag & PaletteSlot31.Tag & CL32.Tag & CL33.Tag & CL34.Tag & CL35.Tag & CL36.Tag & CL37.Tag & CL38.Tag & CL39.Tag & CL40.Tag & CL41.Tag & PaletteSlot42.Tag & PaletteSlot43.Tag & PaletteSlot44.Tag & PaletteSlot45.Tag & PaletteSlot46.Tag & PaletteSlot47.Tag & CL48.Tag & PaletteSlot49.Tag & PaletteSlot50.Tag & PaletteSlot51.Tag & PaletteSlot52.Tag & PaletteSlot53.Tag & PaletteSlot54.Tag & PaletteSlot55.Tag & CL56.Tag & PaletteSlot57.Tag & PaletteSlot58.Tag & CL59.Tag & CL60.Tag & CL61.Tag & CL62.Tag & CL63.Tag & CL64.Tag
+        If Valor = 0 Then Colortone = "0x" & MK1.Tag & MK2.Tag & MK3.Tag & MK4.Tag & MK5.Tag & MK6.Tag & MK7.Tag & MK8.Tag & MK9.Tag & MK10.Tag & MK11.Tag & MK12.Tag & MK13.Tag & MK14.Tag & MK15.Tag & MK16.Tag & MK17.Tag & MK18.Tag & MK19.Tag & MK20.Tag & MK21.Tag & MK22.Tag & MK23.Tag & MK24.Tag & MK25.Tag & MK26.Tag & MK27.Tag & MK28.Tag & MK29.Tag & MK30.Tag & MK31.Tag & MK32.Tag & MK33.Tag & MK34.Tag & MK35.Tag & MK36.Tag & MK37.Tag & MK38.Tag & MK39.Tag & MK40.Tag & MK41.Tag & MK42.Tag & MK43.Tag & MK44.Tag & MK45.Tag & MK46.Tag & MK47.Tag & MK48.Tag & MK49.Tag & MK50.Tag & MK51.Tag & MK52.Tag & MK53.Tag & MK54.Tag & MK55.Tag & MK56.Tag & MK57.Tag & MK58.Tag & MK59.Tag & MK60.Tag & MK61.Tag & MK62.Tag & MK63.Tag & MK64.Tag
+        If Valor = 1 Then Colortone = "0x" & CL1.Tag & CL2.Tag & CL3.Tag & CL4.Tag & CL5.Tag & CL6.Tag & CL7.Tag & CL8.Tag & CL9.Tag & CL10.Tag & CL11.Tag & CL12.Tag & CL13.Tag & CL14.Tag & CL15.Tag & CL16.Tag & CL17.Tag & CL18.Tag & CL19.Tag & CL20.Tag & CL21.Tag & CL22.Tag & CL23.Tag & CL24.Tag & CL25.Tag & CL26.Tag & CL27.Tag & CL28.Tag & CL29.Tag & CL30.Tag & CL31.Tag & CL32.Tag & CL33.Tag & CL34.Tag & CL35.Tag & CL36.Tag & CL37.Tag & CL38.Tag & CL39.Tag & CL40.Tag & CL41.Tag & CL42.Tag & CL43.Tag & CL44.Tag & CL45.Tag & CL46.Tag & CL47.Tag & CL48.Tag & CL49.Tag & CL50.Tag & CL51.Tag & CL52.Tag & CL53.Tag & CL54.Tag & CL55.Tag & CL56.Tag & CL57.Tag & CL58.Tag & CL59.Tag & CL60.Tag & CL61.Tag & CL62.Tag & CL63.Tag & CL64.Tag
         Return Colortone
     End Function
 

@@ -77,9 +77,9 @@ Partial Public Class GuildMaker
     End Function
 
     ''' <summary>
-    ''' Sets every MK, GuildLabel, CL and PaletteSlot control back to transparent with Tag 0: 64 in
-    ''' the first set and 64 in the second. A control added to either set needs its own line here.
-    ''' Called only after a save or create reports success.
+    ''' Sets every MK and CL control back to transparent with Tag 0: 64 in the first set and 64 in
+    ''' the second. A control added to either set needs its own line here. Called only after a save
+    ''' or create reports success.
     ''' </summary>
     Public Function ResetMK()
 
@@ -95,182 +95,182 @@ Partial Public Class GuildMaker
         MK4.BackColor = Color.Transparent
         MK4.Tag = 0
 
-        GuildLabel5.BackColor = Color.Transparent
-        GuildLabel5.Tag = 0
+        MK5.BackColor = Color.Transparent
+        MK5.Tag = 0
 
-        GuildLabel6.BackColor = Color.Transparent
-        GuildLabel6.Tag = 0
+        MK6.BackColor = Color.Transparent
+        MK6.Tag = 0
 
-        GuildLabel7.BackColor = Color.Transparent
-        GuildLabel7.Tag = 0
+        MK7.BackColor = Color.Transparent
+        MK7.Tag = 0
 
         MK8.BackColor = Color.Transparent
         MK8.Tag = 0
 
-        GuildLabel9.BackColor = Color.Transparent
-        GuildLabel9.Tag = 0
+        MK9.BackColor = Color.Transparent
+        MK9.Tag = 0
 
-        GuildLabel10.BackColor = Color.Transparent
-        GuildLabel10.Tag = 0
+        MK10.BackColor = Color.Transparent
+        MK10.Tag = 0
 
-        GuildLabel11.BackColor = Color.Transparent
-        GuildLabel11.Tag = 0
+        MK11.BackColor = Color.Transparent
+        MK11.Tag = 0
 
-        GuildLabel12.BackColor = Color.Transparent
-        GuildLabel12.Tag = 0
+        MK12.BackColor = Color.Transparent
+        MK12.Tag = 0
 
-        GuildLabel13.BackColor = Color.Transparent
-        GuildLabel13.Tag = 0
+        MK13.BackColor = Color.Transparent
+        MK13.Tag = 0
 
-        GuildLabel14.BackColor = Color.Transparent
-        GuildLabel14.Tag = 0
+        MK14.BackColor = Color.Transparent
+        MK14.Tag = 0
 
-        GuildLabel15.BackColor = Color.Transparent
-        GuildLabel15.Tag = 0
+        MK15.BackColor = Color.Transparent
+        MK15.Tag = 0
 
         MK16.BackColor = Color.Transparent
         MK16.Tag = 0
 
-        GuildLabel17.BackColor = Color.Transparent
-        GuildLabel17.Tag = 0
+        MK17.BackColor = Color.Transparent
+        MK17.Tag = 0
 
-        GuildLabel18.BackColor = Color.Transparent
-        GuildLabel18.Tag = 0
+        MK18.BackColor = Color.Transparent
+        MK18.Tag = 0
 
-        GuildLabel19.BackColor = Color.Transparent
-        GuildLabel19.Tag = 0
+        MK19.BackColor = Color.Transparent
+        MK19.Tag = 0
 
-        GuildLabel20.BackColor = Color.Transparent
-        GuildLabel20.Tag = 0
+        MK20.BackColor = Color.Transparent
+        MK20.Tag = 0
 
-        GuildLabel21.BackColor = Color.Transparent
-        GuildLabel21.Tag = 0
+        MK21.BackColor = Color.Transparent
+        MK21.Tag = 0
 
-        GuildLabel22.BackColor = Color.Transparent
-        GuildLabel22.Tag = 0
+        MK22.BackColor = Color.Transparent
+        MK22.Tag = 0
 
-        GuildLabel23.BackColor = Color.Transparent
-        GuildLabel23.Tag = 0
+        MK23.BackColor = Color.Transparent
+        MK23.Tag = 0
 
         MK24.BackColor = Color.Transparent
         MK24.Tag = 0
 
-        GuildLabel25.BackColor = Color.Transparent
-        GuildLabel25.Tag = 0
+        MK25.BackColor = Color.Transparent
+        MK25.Tag = 0
 
-        GuildLabel26.BackColor = Color.Transparent
-        GuildLabel26.Tag = 0
+        MK26.BackColor = Color.Transparent
+        MK26.Tag = 0
 
-        GuildLabel27.BackColor = Color.Transparent
-        GuildLabel27.Tag = 0
+        MK27.BackColor = Color.Transparent
+        MK27.Tag = 0
 
-        GuildLabel28.BackColor = Color.Transparent
-        GuildLabel28.Tag = 0
+        MK28.BackColor = Color.Transparent
+        MK28.Tag = 0
 
-        GuildLabel29.BackColor = Color.Transparent
-        GuildLabel29.Tag = 0
+        MK29.BackColor = Color.Transparent
+        MK29.Tag = 0
 
-        GuildLabel30.BackColor = Color.Transparent
-        GuildLabel30.Tag = 0
+        MK30.BackColor = Color.Transparent
+        MK30.Tag = 0
 
-        GuildLabel31.BackColor = Color.Transparent
-        GuildLabel31.Tag = 0
+        MK31.BackColor = Color.Transparent
+        MK31.Tag = 0
 
         MK32.BackColor = Color.Transparent
         MK32.Tag = 0
 
-        GuildLabel33.BackColor = Color.Transparent
-        GuildLabel33.Tag = 0
+        MK33.BackColor = Color.Transparent
+        MK33.Tag = 0
 
-        GuildLabel34.BackColor = Color.Transparent
-        GuildLabel34.Tag = 0
+        MK34.BackColor = Color.Transparent
+        MK34.Tag = 0
 
-        GuildLabel35.BackColor = Color.Transparent
-        GuildLabel35.Tag = 0
+        MK35.BackColor = Color.Transparent
+        MK35.Tag = 0
 
-        GuildLabel36.BackColor = Color.Transparent
-        GuildLabel36.Tag = 0
+        MK36.BackColor = Color.Transparent
+        MK36.Tag = 0
 
-        GuildLabel37.BackColor = Color.Transparent
-        GuildLabel37.Tag = 0
+        MK37.BackColor = Color.Transparent
+        MK37.Tag = 0
 
-        GuildLabel38.BackColor = Color.Transparent
-        GuildLabel38.Tag = 0
+        MK38.BackColor = Color.Transparent
+        MK38.Tag = 0
 
-        GuildLabel39.BackColor = Color.Transparent
-        GuildLabel39.Tag = 0
+        MK39.BackColor = Color.Transparent
+        MK39.Tag = 0
 
         MK40.BackColor = Color.Transparent
         MK40.Tag = 0
 
-        GuildLabel41.BackColor = Color.Transparent
-        GuildLabel41.Tag = 0
+        MK41.BackColor = Color.Transparent
+        MK41.Tag = 0
 
-        GuildLabel42.BackColor = Color.Transparent
-        GuildLabel42.Tag = 0
+        MK42.BackColor = Color.Transparent
+        MK42.Tag = 0
 
-        GuildLabel43.BackColor = Color.Transparent
-        GuildLabel43.Tag = 0
+        MK43.BackColor = Color.Transparent
+        MK43.Tag = 0
 
-        GuildLabel44.BackColor = Color.Transparent
-        GuildLabel44.Tag = 0
+        MK44.BackColor = Color.Transparent
+        MK44.Tag = 0
 
-        GuildLabel45.BackColor = Color.Transparent
-        GuildLabel45.Tag = 0
+        MK45.BackColor = Color.Transparent
+        MK45.Tag = 0
 
-        GuildLabel46.BackColor = Color.Transparent
-        GuildLabel46.Tag = 0
+        MK46.BackColor = Color.Transparent
+        MK46.Tag = 0
 
-        GuildLabel47.BackColor = Color.Transparent
-        GuildLabel47.Tag = 0
+        MK47.BackColor = Color.Transparent
+        MK47.Tag = 0
 
         MK48.BackColor = Color.Transparent
         MK48.Tag = 0
 
-        GuildLabel49.BackColor = Color.Transparent
-        GuildLabel49.Tag = 0
+        MK49.BackColor = Color.Transparent
+        MK49.Tag = 0
 
-        GuildLabel50.BackColor = Color.Transparent
-        GuildLabel50.Tag = 0
+        MK50.BackColor = Color.Transparent
+        MK50.Tag = 0
 
-        GuildLabel51.BackColor = Color.Transparent
-        GuildLabel51.Tag = 0
+        MK51.BackColor = Color.Transparent
+        MK51.Tag = 0
 
-        GuildLabel52.BackColor = Color.Transparent
-        GuildLabel52.Tag = 0
+        MK52.BackColor = Color.Transparent
+        MK52.Tag = 0
 
-        GuildLabel53.BackColor = Color.Transparent
-        GuildLabel53.Tag = 0
+        MK53.BackColor = Color.Transparent
+        MK53.Tag = 0
 
-        GuildLabel54.BackColor = Color.Transparent
-        GuildLabel54.Tag = 0
+        MK54.BackColor = Color.Transparent
+        MK54.Tag = 0
 
-        GuildLabel55.BackColor = Color.Transparent
-        GuildLabel55.Tag = 0
+        MK55.BackColor = Color.Transparent
+        MK55.Tag = 0
 
         MK56.BackColor = Color.Transparent
         MK56.Tag = 0
 
-        GuildLabel57.BackColor = Color.Transparent
-        GuildLabel57.Tag = 0
+        MK57.BackColor = Color.Transparent
+        MK57.Tag = 0
 
-        GuildLabel58.BackColor = Color.Transparent
-        GuildLabel58.Tag = 0
+        MK58.BackColor = Color.Transparent
+        MK58.Tag = 0
 
-        GuildLabel59.BackColor = Color.Transparent
-        GuildLabel59.Tag = 0
+        MK59.BackColor = Color.Transparent
+        MK59.Tag = 0
 
-        GuildLabel60.BackColor = Color.Transparent
-        GuildLabel60.Tag = 0
+        MK60.BackColor = Color.Transparent
+        MK60.Tag = 0
 
-        GuildLabel61.BackColor = Color.Transparent
-        GuildLabel61.Tag = 0
+        MK61.BackColor = Color.Transparent
+        MK61.Tag = 0
 
-        GuildLabel62.BackColor = Color.Transparent
-        GuildLabel62.Tag = 0
+        MK62.BackColor = Color.Transparent
+        MK62.Tag = 0
 
-        GuildLabel63.BackColor = Color.Transparent
-        GuildLabel63.Tag = 0
+        MK63.BackColor = Color.Transparent
+        MK63.Tag = 0
 
         MK64.BackColor = Color.Transparent
         MK64.Tag = 0
@@ -317,56 +317,56 @@ Partial Public Class GuildMaker
         CL14.BackColor = Color.Transparent
         CL14.Tag = 0
 
-        PaletteSlot15.BackColor = Color.Transparent
-        PaletteSlot15.Tag = 0
+        CL15.BackColor = Color.Transparent
+        CL15.Tag = 0
 
         CL16.BackColor = Color.Transparent
         CL16.Tag = 0
 
-        PaletteSlot17.BackColor = Color.Transparent
-        PaletteSlot17.Tag = 0
+        CL17.BackColor = Color.Transparent
+        CL17.Tag = 0
 
-        PaletteSlot18.BackColor = Color.Transparent
-        PaletteSlot18.Tag = 0
+        CL18.BackColor = Color.Transparent
+        CL18.Tag = 0
 
-        PaletteSlot19.BackColor = Color.Transparent
-        PaletteSlot19.Tag = 0
+        CL19.BackColor = Color.Transparent
+        CL19.Tag = 0
 
-        PaletteSlot20.BackColor = Color.Transparent
-        PaletteSlot20.Tag = 0
+        CL20.BackColor = Color.Transparent
+        CL20.Tag = 0
 
-        PaletteSlot21.BackColor = Color.Transparent
-        PaletteSlot21.Tag = 0
+        CL21.BackColor = Color.Transparent
+        CL21.Tag = 0
 
-        PaletteSlot22.BackColor = Color.Transparent
-        PaletteSlot22.Tag = 0
+        CL22.BackColor = Color.Transparent
+        CL22.Tag = 0
 
-        PaletteSlot23.BackColor = Color.Transparent
-        PaletteSlot23.Tag = 0
+        CL23.BackColor = Color.Transparent
+        CL23.Tag = 0
 
         CL24.BackColor = Color.Transparent
         CL24.Tag = 0
 
-        PaletteSlot25.BackColor = Color.Transparent
-        PaletteSlot25.Tag = 0
+        CL25.BackColor = Color.Transparent
+        CL25.Tag = 0
 
-        PaletteSlot26.BackColor = Color.Transparent
-        PaletteSlot26.Tag = 0
+        CL26.BackColor = Color.Transparent
+        CL26.Tag = 0
 
-        PaletteSlot27.BackColor = Color.Transparent
-        PaletteSlot27.Tag = 0
+        CL27.BackColor = Color.Transparent
+        CL27.Tag = 0
 
-        PaletteSlot28.BackColor = Color.Transparent
-        PaletteSlot28.Tag = 0
+        CL28.BackColor = Color.Transparent
+        CL28.Tag = 0
 
-        PaletteSlot29.BackColor = Color.Transparent
-        PaletteSlot29.Tag = 0
+        CL29.BackColor = Color.Transparent
+        CL29.Tag = 0
 
-        PaletteSlot30.BackColor = Color.Transparent
-        PaletteSlot30.Tag = 0
+        CL30.BackColor = Color.Transparent
+        CL30.Tag = 0
 
-        PaletteSlot31.BackColor = Color.Transparent
-        PaletteSlot31.Tag = 0
+        CL31.BackColor = Color.Transparent
+        CL31.Tag = 0
 
         CL32.BackColor = Color.Transparent
         CL32.Tag = 0
@@ -398,56 +398,56 @@ Partial Public Class GuildMaker
         CL41.BackColor = Color.Transparent
         CL41.Tag = 0
 
-        PaletteSlot42.BackColor = Color.Transparent
-        PaletteSlot42.Tag = 0
+        CL42.BackColor = Color.Transparent
+        CL42.Tag = 0
 
-        PaletteSlot43.BackColor = Color.Transparent
-        PaletteSlot43.Tag = 0
+        CL43.BackColor = Color.Transparent
+        CL43.Tag = 0
 
-        PaletteSlot44.BackColor = Color.Transparent
-        PaletteSlot44.Tag = 0
+        CL44.BackColor = Color.Transparent
+        CL44.Tag = 0
 
-        PaletteSlot45.BackColor = Color.Transparent
-        PaletteSlot45.Tag = 0
+        CL45.BackColor = Color.Transparent
+        CL45.Tag = 0
 
-        PaletteSlot46.BackColor = Color.Transparent
-        PaletteSlot46.Tag = 0
+        CL46.BackColor = Color.Transparent
+        CL46.Tag = 0
 
-        PaletteSlot47.BackColor = Color.Transparent
-        PaletteSlot47.Tag = 0
+        CL47.BackColor = Color.Transparent
+        CL47.Tag = 0
 
         CL48.BackColor = Color.Transparent
         CL48.Tag = 0
 
-        PaletteSlot49.BackColor = Color.Transparent
-        PaletteSlot49.Tag = 0
+        CL49.BackColor = Color.Transparent
+        CL49.Tag = 0
 
-        PaletteSlot50.BackColor = Color.Transparent
-        PaletteSlot50.Tag = 0
+        CL50.BackColor = Color.Transparent
+        CL50.Tag = 0
 
-        PaletteSlot51.BackColor = Color.Transparent
-        PaletteSlot51.Tag = 0
+        CL51.BackColor = Color.Transparent
+        CL51.Tag = 0
 
-        PaletteSlot52.BackColor = Color.Transparent
-        PaletteSlot52.Tag = 0
+        CL52.BackColor = Color.Transparent
+        CL52.Tag = 0
 
-        PaletteSlot53.BackColor = Color.Transparent
-        PaletteSlot53.Tag = 0
+        CL53.BackColor = Color.Transparent
+        CL53.Tag = 0
 
-        PaletteSlot54.BackColor = Color.Transparent
-        PaletteSlot54.Tag = 0
+        CL54.BackColor = Color.Transparent
+        CL54.Tag = 0
 
-        PaletteSlot55.BackColor = Color.Transparent
-        PaletteSlot55.Tag = 0
+        CL55.BackColor = Color.Transparent
+        CL55.Tag = 0
 
         CL56.BackColor = Color.Transparent
         CL56.Tag = 0
 
-        PaletteSlot57.BackColor = Color.Transparent
-        PaletteSlot57.Tag = 0
+        CL57.BackColor = Color.Transparent
+        CL57.Tag = 0
 
-        PaletteSlot58.BackColor = Color.Transparent
-        PaletteSlot58.Tag = 0
+        CL58.BackColor = Color.Transparent
+        CL58.Tag = 0
 
         CL59.BackColor = Color.Transparent
         CL59.Tag = 0

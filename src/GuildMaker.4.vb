@@ -440,372 +440,367 @@ Partial Public Class GuildMaker
 
     End Sub
 
-    ''' <summary>
-    ''' The handler name uses the cell number, but from here on the control is GuildLabel plus that
-    ''' number. Cells 1 to 4 and every multiple of 8 are MK controls; all cells follow the same copy
-    ''' rule.
-    ''' </summary>
-    Private Sub MK5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel5.Click
+    Private Sub MK5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK5.Click
 
-        GuildLabel5.BackColor = CurrentColor.BackColor
-        GuildLabel5.Tag = CurrentColor.Tag
+        MK5.BackColor = CurrentColor.BackColor
+        MK5.Tag = CurrentColor.Tag
 
     End Sub
 
-    Private Sub MK6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel6.Click
+    Private Sub MK6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK6.Click
 
-        GuildLabel6.BackColor = CurrentColor.BackColor
-        GuildLabel6.Tag = CurrentColor.Tag
-
-    End Sub
-
-    Private Sub MK7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel7.Click
-
-        GuildLabel7.BackColor = CurrentColor.BackColor
-        GuildLabel7.Tag = CurrentColor.Tag
+        MK6.BackColor = CurrentColor.BackColor
+        MK6.Tag = CurrentColor.Tag
 
     End Sub
 
-    Private Sub MK9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel9.Click
+    Private Sub MK7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK7.Click
 
-        GuildLabel9.BackColor = CurrentColor.BackColor
-        GuildLabel9.Tag = CurrentColor.Tag
-
-    End Sub
-
-    Private Sub MK10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel10.Click
-
-        GuildLabel10.BackColor = CurrentColor.BackColor
-        GuildLabel10.Tag = CurrentColor.Tag
+        MK7.BackColor = CurrentColor.BackColor
+        MK7.Tag = CurrentColor.Tag
 
     End Sub
 
-    Private Sub MK11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel11.Click
+    Private Sub MK9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK9.Click
 
-        GuildLabel11.BackColor = CurrentColor.BackColor
-        GuildLabel11.Tag = CurrentColor.Tag
-
-    End Sub
-
-    Private Sub MK12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel12.Click
-
-        GuildLabel12.BackColor = CurrentColor.BackColor
-        GuildLabel12.Tag = CurrentColor.Tag
+        MK9.BackColor = CurrentColor.BackColor
+        MK9.Tag = CurrentColor.Tag
 
     End Sub
 
-    Private Sub MK13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel13.Click
+    Private Sub MK10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK10.Click
 
-        GuildLabel13.BackColor = CurrentColor.BackColor
-        GuildLabel13.Tag = CurrentColor.Tag
-
-    End Sub
-
-    Private Sub MK14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel14.Click
-
-        GuildLabel14.BackColor = CurrentColor.BackColor
-        GuildLabel14.Tag = CurrentColor.Tag
+        MK10.BackColor = CurrentColor.BackColor
+        MK10.Tag = CurrentColor.Tag
 
     End Sub
 
-    Private Sub MK15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel15.Click
+    Private Sub MK11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK11.Click
 
-        GuildLabel15.BackColor = CurrentColor.BackColor
-        GuildLabel15.Tag = CurrentColor.Tag
-
-    End Sub
-
-    Private Sub MK17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel17.Click
-
-        GuildLabel17.BackColor = CurrentColor.BackColor
-        GuildLabel17.Tag = CurrentColor.Tag
+        MK11.BackColor = CurrentColor.BackColor
+        MK11.Tag = CurrentColor.Tag
 
     End Sub
 
-    Private Sub MK18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel18.Click
+    Private Sub MK12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK12.Click
 
-        GuildLabel18.BackColor = CurrentColor.BackColor
-        GuildLabel18.Tag = CurrentColor.Tag
-
-    End Sub
-
-    Private Sub MK19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel19.Click
-
-        GuildLabel19.BackColor = CurrentColor.BackColor
-        GuildLabel19.Tag = CurrentColor.Tag
+        MK12.BackColor = CurrentColor.BackColor
+        MK12.Tag = CurrentColor.Tag
 
     End Sub
 
-    Private Sub MK20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel20.Click
+    Private Sub MK13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK13.Click
 
-        GuildLabel20.BackColor = CurrentColor.BackColor
-        GuildLabel20.Tag = CurrentColor.Tag
-
-    End Sub
-
-    Private Sub MK21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel21.Click
-
-        GuildLabel21.BackColor = CurrentColor.BackColor
-        GuildLabel21.Tag = CurrentColor.Tag
+        MK13.BackColor = CurrentColor.BackColor
+        MK13.Tag = CurrentColor.Tag
 
     End Sub
 
-    Private Sub MK22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel22.Click
+    Private Sub MK14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK14.Click
 
-        GuildLabel22.BackColor = CurrentColor.BackColor
-        GuildLabel22.Tag = CurrentColor.Tag
-
-    End Sub
-
-    Private Sub MK23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel23.Click
-
-        GuildLabel23.BackColor = CurrentColor.BackColor
-        GuildLabel23.Tag = CurrentColor.Tag
+        MK14.BackColor = CurrentColor.BackColor
+        MK14.Tag = CurrentColor.Tag
 
     End Sub
 
-    Private Sub MK25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel25.Click
+    Private Sub MK15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK15.Click
 
-        GuildLabel25.BackColor = CurrentColor.BackColor
-        GuildLabel25.Tag = CurrentColor.Tag
-
-    End Sub
-
-    Private Sub MK26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel26.Click
-
-        GuildLabel26.BackColor = CurrentColor.BackColor
-        GuildLabel26.Tag = CurrentColor.Tag
+        MK15.BackColor = CurrentColor.BackColor
+        MK15.Tag = CurrentColor.Tag
 
     End Sub
 
-    Private Sub MK27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel27.Click
+    Private Sub MK17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK17.Click
 
-        GuildLabel27.BackColor = CurrentColor.BackColor
-        GuildLabel27.Tag = CurrentColor.Tag
-
-    End Sub
-
-    Private Sub MK28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel28.Click
-
-        GuildLabel28.BackColor = CurrentColor.BackColor
-        GuildLabel28.Tag = CurrentColor.Tag
+        MK17.BackColor = CurrentColor.BackColor
+        MK17.Tag = CurrentColor.Tag
 
     End Sub
 
-    Private Sub MK29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel29.Click
+    Private Sub MK18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK18.Click
 
-        GuildLabel29.BackColor = CurrentColor.BackColor
-        GuildLabel29.Tag = CurrentColor.Tag
-
-    End Sub
-
-    Private Sub MK30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel30.Click
-
-        GuildLabel30.BackColor = CurrentColor.BackColor
-        GuildLabel30.Tag = CurrentColor.Tag
+        MK18.BackColor = CurrentColor.BackColor
+        MK18.Tag = CurrentColor.Tag
 
     End Sub
 
-    Private Sub MK31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel31.Click
+    Private Sub MK19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK19.Click
 
-        GuildLabel31.BackColor = CurrentColor.BackColor
-        GuildLabel31.Tag = CurrentColor.Tag
-
-    End Sub
-
-    Private Sub MK33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel33.Click
-
-        GuildLabel33.BackColor = CurrentColor.BackColor
-        GuildLabel33.Tag = CurrentColor.Tag
+        MK19.BackColor = CurrentColor.BackColor
+        MK19.Tag = CurrentColor.Tag
 
     End Sub
 
-    Private Sub MK34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel34.Click
+    Private Sub MK20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK20.Click
 
-        GuildLabel34.BackColor = CurrentColor.BackColor
-        GuildLabel34.Tag = CurrentColor.Tag
-
-    End Sub
-
-    Private Sub MK35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel35.Click
-
-        GuildLabel35.BackColor = CurrentColor.BackColor
-        GuildLabel35.Tag = CurrentColor.Tag
+        MK20.BackColor = CurrentColor.BackColor
+        MK20.Tag = CurrentColor.Tag
 
     End Sub
 
-    Private Sub MK36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel36.Click
+    Private Sub MK21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK21.Click
 
-        GuildLabel36.BackColor = CurrentColor.BackColor
-        GuildLabel36.Tag = CurrentColor.Tag
-
-    End Sub
-
-    Private Sub MK37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel37.Click
-
-        GuildLabel37.BackColor = CurrentColor.BackColor
-        GuildLabel37.Tag = CurrentColor.Tag
+        MK21.BackColor = CurrentColor.BackColor
+        MK21.Tag = CurrentColor.Tag
 
     End Sub
 
-    Private Sub MK38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel38.Click
+    Private Sub MK22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK22.Click
 
-        GuildLabel38.BackColor = CurrentColor.BackColor
-        GuildLabel38.Tag = CurrentColor.Tag
-
-    End Sub
-
-    Private Sub MK39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel39.Click
-
-        GuildLabel39.BackColor = CurrentColor.BackColor
-        GuildLabel39.Tag = CurrentColor.Tag
+        MK22.BackColor = CurrentColor.BackColor
+        MK22.Tag = CurrentColor.Tag
 
     End Sub
 
-    Private Sub MK41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel41.Click
+    Private Sub MK23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK23.Click
 
-        GuildLabel41.BackColor = CurrentColor.BackColor
-        GuildLabel41.Tag = CurrentColor.Tag
-
-    End Sub
-
-    Private Sub MK42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel42.Click
-
-        GuildLabel42.BackColor = CurrentColor.BackColor
-        GuildLabel42.Tag = CurrentColor.Tag
+        MK23.BackColor = CurrentColor.BackColor
+        MK23.Tag = CurrentColor.Tag
 
     End Sub
 
-    Private Sub MK43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel43.Click
+    Private Sub MK25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK25.Click
 
-        GuildLabel43.BackColor = CurrentColor.BackColor
-        GuildLabel43.Tag = CurrentColor.Tag
-
-    End Sub
-
-    Private Sub MK44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel44.Click
-
-        GuildLabel44.BackColor = CurrentColor.BackColor
-        GuildLabel44.Tag = CurrentColor.Tag
+        MK25.BackColor = CurrentColor.BackColor
+        MK25.Tag = CurrentColor.Tag
 
     End Sub
 
-    Private Sub MK45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel45.Click
+    Private Sub MK26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK26.Click
 
-        GuildLabel45.BackColor = CurrentColor.BackColor
-        GuildLabel45.Tag = CurrentColor.Tag
-
-    End Sub
-
-    Private Sub MK46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel46.Click
-
-        GuildLabel46.BackColor = CurrentColor.BackColor
-        GuildLabel46.Tag = CurrentColor.Tag
+        MK26.BackColor = CurrentColor.BackColor
+        MK26.Tag = CurrentColor.Tag
 
     End Sub
 
-    Private Sub MK47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel47.Click
+    Private Sub MK27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK27.Click
 
-        GuildLabel47.BackColor = CurrentColor.BackColor
-        GuildLabel47.Tag = CurrentColor.Tag
-
-    End Sub
-
-    Private Sub MK49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel49.Click
-
-        GuildLabel49.BackColor = CurrentColor.BackColor
-        GuildLabel49.Tag = CurrentColor.Tag
+        MK27.BackColor = CurrentColor.BackColor
+        MK27.Tag = CurrentColor.Tag
 
     End Sub
 
-    Private Sub MK50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel50.Click
+    Private Sub MK28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK28.Click
 
-        GuildLabel50.BackColor = CurrentColor.BackColor
-        GuildLabel50.Tag = CurrentColor.Tag
-
-    End Sub
-
-    Private Sub MK51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel51.Click
-
-        GuildLabel51.BackColor = CurrentColor.BackColor
-        GuildLabel51.Tag = CurrentColor.Tag
+        MK28.BackColor = CurrentColor.BackColor
+        MK28.Tag = CurrentColor.Tag
 
     End Sub
 
-    Private Sub MK52_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel52.Click
+    Private Sub MK29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK29.Click
 
-        GuildLabel52.BackColor = CurrentColor.BackColor
-        GuildLabel52.Tag = CurrentColor.Tag
-
-    End Sub
-
-    Private Sub MK53_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel53.Click
-
-        GuildLabel53.BackColor = CurrentColor.BackColor
-        GuildLabel53.Tag = CurrentColor.Tag
+        MK29.BackColor = CurrentColor.BackColor
+        MK29.Tag = CurrentColor.Tag
 
     End Sub
 
-    Private Sub MK54_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel54.Click
+    Private Sub MK30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK30.Click
 
-        GuildLabel54.BackColor = CurrentColor.BackColor
-        GuildLabel54.Tag = CurrentColor.Tag
-
-    End Sub
-
-    Private Sub MK55_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel55.Click
-
-        GuildLabel55.BackColor = CurrentColor.BackColor
-        GuildLabel55.Tag = CurrentColor.Tag
+        MK30.BackColor = CurrentColor.BackColor
+        MK30.Tag = CurrentColor.Tag
 
     End Sub
 
-    Private Sub MK57_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel57.Click
+    Private Sub MK31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK31.Click
 
-        GuildLabel57.BackColor = CurrentColor.BackColor
-        GuildLabel57.Tag = CurrentColor.Tag
-
-    End Sub
-
-    Private Sub MK58_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel58.Click
-
-        GuildLabel58.BackColor = CurrentColor.BackColor
-        GuildLabel58.Tag = CurrentColor.Tag
+        MK31.BackColor = CurrentColor.BackColor
+        MK31.Tag = CurrentColor.Tag
 
     End Sub
 
-    Private Sub MK59_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel59.Click
+    Private Sub MK33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK33.Click
 
-        GuildLabel59.BackColor = CurrentColor.BackColor
-        GuildLabel59.Tag = CurrentColor.Tag
-
-    End Sub
-
-    Private Sub MK60_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel60.Click
-
-        GuildLabel60.BackColor = CurrentColor.BackColor
-        GuildLabel60.Tag = CurrentColor.Tag
+        MK33.BackColor = CurrentColor.BackColor
+        MK33.Tag = CurrentColor.Tag
 
     End Sub
 
-    Private Sub MK61_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel61.Click
+    Private Sub MK34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK34.Click
 
-        GuildLabel61.BackColor = CurrentColor.BackColor
-        GuildLabel61.Tag = CurrentColor.Tag
-
-    End Sub
-
-    Private Sub MK62_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel62.Click
-
-        GuildLabel62.BackColor = CurrentColor.BackColor
-        GuildLabel62.Tag = CurrentColor.Tag
+        MK34.BackColor = CurrentColor.BackColor
+        MK34.Tag = CurrentColor.Tag
 
     End Sub
 
-    Private Sub MK63_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuildLabel63.Click
+    Private Sub MK35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK35.Click
 
-        GuildLabel63.BackColor = CurrentColor.BackColor
-        GuildLabel63.Tag = CurrentColor.Tag
+        MK35.BackColor = CurrentColor.BackColor
+        MK35.Tag = CurrentColor.Tag
+
+    End Sub
+
+    Private Sub MK36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK36.Click
+
+        MK36.BackColor = CurrentColor.BackColor
+        MK36.Tag = CurrentColor.Tag
+
+    End Sub
+
+    Private Sub MK37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK37.Click
+
+        MK37.BackColor = CurrentColor.BackColor
+        MK37.Tag = CurrentColor.Tag
+
+    End Sub
+
+    Private Sub MK38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK38.Click
+
+        MK38.BackColor = CurrentColor.BackColor
+        MK38.Tag = CurrentColor.Tag
+
+    End Sub
+
+    Private Sub MK39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK39.Click
+
+        MK39.BackColor = CurrentColor.BackColor
+        MK39.Tag = CurrentColor.Tag
+
+    End Sub
+
+    Private Sub MK41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK41.Click
+
+        MK41.BackColor = CurrentColor.BackColor
+        MK41.Tag = CurrentColor.Tag
+
+    End Sub
+
+    Private Sub MK42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK42.Click
+
+        MK42.BackColor = CurrentColor.BackColor
+        MK42.Tag = CurrentColor.Tag
+
+    End Sub
+
+    Private Sub MK43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK43.Click
+
+        MK43.BackColor = CurrentColor.BackColor
+        MK43.Tag = CurrentColor.Tag
+
+    End Sub
+
+    Private Sub MK44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK44.Click
+
+        MK44.BackColor = CurrentColor.BackColor
+        MK44.Tag = CurrentColor.Tag
+
+    End Sub
+
+    Private Sub MK45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK45.Click
+
+        MK45.BackColor = CurrentColor.BackColor
+        MK45.Tag = CurrentColor.Tag
+
+    End Sub
+
+    Private Sub MK46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK46.Click
+
+        MK46.BackColor = CurrentColor.BackColor
+        MK46.Tag = CurrentColor.Tag
+
+    End Sub
+
+    Private Sub MK47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK47.Click
+
+        MK47.BackColor = CurrentColor.BackColor
+        MK47.Tag = CurrentColor.Tag
+
+    End Sub
+
+    Private Sub MK49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK49.Click
+
+        MK49.BackColor = CurrentColor.BackColor
+        MK49.Tag = CurrentColor.Tag
+
+    End Sub
+
+    Private Sub MK50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK50.Click
+
+        MK50.BackColor = CurrentColor.BackColor
+        MK50.Tag = CurrentColor.Tag
+
+    End Sub
+
+    Private Sub MK51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK51.Click
+
+        MK51.BackColor = CurrentColor.BackColor
+        MK51.Tag = CurrentColor.Tag
+
+    End Sub
+
+    Private Sub MK52_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK52.Click
+
+        MK52.BackColor = CurrentColor.BackColor
+        MK52.Tag = CurrentColor.Tag
+
+    End Sub
+
+    Private Sub MK53_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK53.Click
+
+        MK53.BackColor = CurrentColor.BackColor
+        MK53.Tag = CurrentColor.Tag
+
+    End Sub
+
+    Private Sub MK54_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK54.Click
+
+        MK54.BackColor = CurrentColor.BackColor
+        MK54.Tag = CurrentColor.Tag
+
+    End Sub
+
+    Private Sub MK55_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK55.Click
+
+        MK55.BackColor = CurrentColor.BackColor
+        MK55.Tag = CurrentColor.Tag
+
+    End Sub
+
+    Private Sub MK57_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK57.Click
+
+        MK57.BackColor = CurrentColor.BackColor
+        MK57.Tag = CurrentColor.Tag
+
+    End Sub
+
+    Private Sub MK58_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK58.Click
+
+        MK58.BackColor = CurrentColor.BackColor
+        MK58.Tag = CurrentColor.Tag
+
+    End Sub
+
+    Private Sub MK59_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK59.Click
+
+        MK59.BackColor = CurrentColor.BackColor
+        MK59.Tag = CurrentColor.Tag
+
+    End Sub
+
+    Private Sub MK60_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK60.Click
+
+        MK60.BackColor = CurrentColor.BackColor
+        MK60.Tag = CurrentColor.Tag
+
+    End Sub
+
+    Private Sub MK61_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK61.Click
+
+        MK61.BackColor = CurrentColor.BackColor
+        MK61.Tag = CurrentColor.Tag
+
+    End Sub
+
+    Private Sub MK62_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK62.Click
+
+        MK62.BackColor = CurrentColor.BackColor
+        MK62.Tag = CurrentColor.Tag
+
+    End Sub
+
+    Private Sub MK63_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MK63.Click
+
+        MK63.BackColor = CurrentColor.BackColor
+        MK63.Tag = CurrentColor.Tag
 
     End Sub
 

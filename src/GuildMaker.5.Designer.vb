@@ -19,58 +19,58 @@ Partial Class GuildMaker
         Me.MK2 = New System.Windows.Forms.Label
         Me.MK3 = New System.Windows.Forms.Label
         Me.MK4 = New System.Windows.Forms.Label
-        Me.GuildLabel5 = New System.Windows.Forms.Label
-        Me.GuildLabel6 = New System.Windows.Forms.Label
-        Me.GuildLabel7 = New System.Windows.Forms.Label
-        Me.GuildLabel15 = New System.Windows.Forms.Label
-        Me.GuildLabel14 = New System.Windows.Forms.Label
-        Me.GuildLabel13 = New System.Windows.Forms.Label
-        Me.GuildLabel12 = New System.Windows.Forms.Label
-        Me.GuildLabel11 = New System.Windows.Forms.Label
-        Me.GuildLabel10 = New System.Windows.Forms.Label
-        Me.GuildLabel9 = New System.Windows.Forms.Label
-        Me.GuildLabel23 = New System.Windows.Forms.Label
-        Me.GuildLabel22 = New System.Windows.Forms.Label
-        Me.GuildLabel21 = New System.Windows.Forms.Label
-        Me.GuildLabel20 = New System.Windows.Forms.Label
-        Me.GuildLabel19 = New System.Windows.Forms.Label
-        Me.GuildLabel18 = New System.Windows.Forms.Label
-        Me.GuildLabel17 = New System.Windows.Forms.Label
-        Me.GuildLabel31 = New System.Windows.Forms.Label
-        Me.GuildLabel30 = New System.Windows.Forms.Label
-        Me.GuildLabel29 = New System.Windows.Forms.Label
-        Me.GuildLabel28 = New System.Windows.Forms.Label
-        Me.GuildLabel27 = New System.Windows.Forms.Label
-        Me.GuildLabel26 = New System.Windows.Forms.Label
-        Me.GuildLabel25 = New System.Windows.Forms.Label
-        Me.GuildLabel39 = New System.Windows.Forms.Label
-        Me.GuildLabel38 = New System.Windows.Forms.Label
-        Me.GuildLabel37 = New System.Windows.Forms.Label
-        Me.GuildLabel36 = New System.Windows.Forms.Label
-        Me.GuildLabel35 = New System.Windows.Forms.Label
-        Me.GuildLabel34 = New System.Windows.Forms.Label
-        Me.GuildLabel33 = New System.Windows.Forms.Label
-        Me.GuildLabel47 = New System.Windows.Forms.Label
-        Me.GuildLabel46 = New System.Windows.Forms.Label
-        Me.GuildLabel45 = New System.Windows.Forms.Label
-        Me.GuildLabel44 = New System.Windows.Forms.Label
-        Me.GuildLabel43 = New System.Windows.Forms.Label
-        Me.GuildLabel42 = New System.Windows.Forms.Label
-        Me.GuildLabel41 = New System.Windows.Forms.Label
-        Me.GuildLabel55 = New System.Windows.Forms.Label
-        Me.GuildLabel54 = New System.Windows.Forms.Label
-        Me.GuildLabel53 = New System.Windows.Forms.Label
-        Me.GuildLabel52 = New System.Windows.Forms.Label
-        Me.GuildLabel51 = New System.Windows.Forms.Label
-        Me.GuildLabel50 = New System.Windows.Forms.Label
-        Me.GuildLabel49 = New System.Windows.Forms.Label
-        Me.GuildLabel63 = New System.Windows.Forms.Label
-        Me.GuildLabel62 = New System.Windows.Forms.Label
-        Me.GuildLabel61 = New System.Windows.Forms.Label
-        Me.GuildLabel60 = New System.Windows.Forms.Label
-        Me.GuildLabel59 = New System.Windows.Forms.Label
-        Me.GuildLabel58 = New System.Windows.Forms.Label
-        Me.GuildLabel57 = New System.Windows.Forms.Label
+        Me.MK5 = New System.Windows.Forms.Label
+        Me.MK6 = New System.Windows.Forms.Label
+        Me.MK7 = New System.Windows.Forms.Label
+        Me.MK15 = New System.Windows.Forms.Label
+        Me.MK14 = New System.Windows.Forms.Label
+        Me.MK13 = New System.Windows.Forms.Label
+        Me.MK12 = New System.Windows.Forms.Label
+        Me.MK11 = New System.Windows.Forms.Label
+        Me.MK10 = New System.Windows.Forms.Label
+        Me.MK9 = New System.Windows.Forms.Label
+        Me.MK23 = New System.Windows.Forms.Label
+        Me.MK22 = New System.Windows.Forms.Label
+        Me.MK21 = New System.Windows.Forms.Label
+        Me.MK20 = New System.Windows.Forms.Label
+        Me.MK19 = New System.Windows.Forms.Label
+        Me.MK18 = New System.Windows.Forms.Label
+        Me.MK17 = New System.Windows.Forms.Label
+        Me.MK31 = New System.Windows.Forms.Label
+        Me.MK30 = New System.Windows.Forms.Label
+        Me.MK29 = New System.Windows.Forms.Label
+        Me.MK28 = New System.Windows.Forms.Label
+        Me.MK27 = New System.Windows.Forms.Label
+        Me.MK26 = New System.Windows.Forms.Label
+        Me.MK25 = New System.Windows.Forms.Label
+        Me.MK39 = New System.Windows.Forms.Label
+        Me.MK38 = New System.Windows.Forms.Label
+        Me.MK37 = New System.Windows.Forms.Label
+        Me.MK36 = New System.Windows.Forms.Label
+        Me.MK35 = New System.Windows.Forms.Label
+        Me.MK34 = New System.Windows.Forms.Label
+        Me.MK33 = New System.Windows.Forms.Label
+        Me.MK47 = New System.Windows.Forms.Label
+        Me.MK46 = New System.Windows.Forms.Label
+        Me.MK45 = New System.Windows.Forms.Label
+        Me.MK44 = New System.Windows.Forms.Label
+        Me.MK43 = New System.Windows.Forms.Label
+        Me.MK42 = New System.Windows.Forms.Label
+        Me.MK41 = New System.Windows.Forms.Label
+        Me.MK55 = New System.Windows.Forms.Label
+        Me.MK54 = New System.Windows.Forms.Label
+        Me.MK53 = New System.Windows.Forms.Label
+        Me.MK52 = New System.Windows.Forms.Label
+        Me.MK51 = New System.Windows.Forms.Label
+        Me.MK50 = New System.Windows.Forms.Label
+        Me.MK49 = New System.Windows.Forms.Label
+        Me.MK63 = New System.Windows.Forms.Label
+        Me.MK62 = New System.Windows.Forms.Label
+        Me.MK61 = New System.Windows.Forms.Label
+        Me.MK60 = New System.Windows.Forms.Label
+        Me.MK59 = New System.Windows.Forms.Label
+        Me.MK58 = New System.Windows.Forms.Label
+        Me.MK57 = New System.Windows.Forms.Label
         Me.MK64 = New System.Windows.Forms.Label
         Me.MK56 = New System.Windows.Forms.Label
         Me.MK48 = New System.Windows.Forms.Label
@@ -124,36 +124,36 @@ Partial Class GuildMaker
         Me.CL41 = New System.Windows.Forms.Label
         Me.CL59 = New System.Windows.Forms.Label
         Me.CL33 = New System.Windows.Forms.Label
-        Me.PaletteSlot15 = New System.Windows.Forms.Label
-        Me.PaletteSlot42 = New System.Windows.Forms.Label
-        Me.PaletteSlot58 = New System.Windows.Forms.Label
-        Me.PaletteSlot31 = New System.Windows.Forms.Label
-        Me.PaletteSlot17 = New System.Windows.Forms.Label
-        Me.PaletteSlot43 = New System.Windows.Forms.Label
-        Me.PaletteSlot57 = New System.Windows.Forms.Label
-        Me.PaletteSlot30 = New System.Windows.Forms.Label
-        Me.PaletteSlot18 = New System.Windows.Forms.Label
-        Me.PaletteSlot44 = New System.Windows.Forms.Label
-        Me.PaletteSlot55 = New System.Windows.Forms.Label
-        Me.PaletteSlot29 = New System.Windows.Forms.Label
-        Me.PaletteSlot19 = New System.Windows.Forms.Label
-        Me.PaletteSlot45 = New System.Windows.Forms.Label
-        Me.PaletteSlot54 = New System.Windows.Forms.Label
-        Me.PaletteSlot28 = New System.Windows.Forms.Label
-        Me.PaletteSlot20 = New System.Windows.Forms.Label
-        Me.PaletteSlot46 = New System.Windows.Forms.Label
-        Me.PaletteSlot53 = New System.Windows.Forms.Label
-        Me.PaletteSlot27 = New System.Windows.Forms.Label
-        Me.PaletteSlot21 = New System.Windows.Forms.Label
-        Me.PaletteSlot47 = New System.Windows.Forms.Label
-        Me.PaletteSlot52 = New System.Windows.Forms.Label
-        Me.PaletteSlot26 = New System.Windows.Forms.Label
-        Me.PaletteSlot22 = New System.Windows.Forms.Label
-        Me.PaletteSlot49 = New System.Windows.Forms.Label
-        Me.PaletteSlot51 = New System.Windows.Forms.Label
-        Me.PaletteSlot25 = New System.Windows.Forms.Label
-        Me.PaletteSlot23 = New System.Windows.Forms.Label
-        Me.PaletteSlot50 = New System.Windows.Forms.Label
+        Me.CL15 = New System.Windows.Forms.Label
+        Me.CL42 = New System.Windows.Forms.Label
+        Me.CL58 = New System.Windows.Forms.Label
+        Me.CL31 = New System.Windows.Forms.Label
+        Me.CL17 = New System.Windows.Forms.Label
+        Me.CL43 = New System.Windows.Forms.Label
+        Me.CL57 = New System.Windows.Forms.Label
+        Me.CL30 = New System.Windows.Forms.Label
+        Me.CL18 = New System.Windows.Forms.Label
+        Me.CL44 = New System.Windows.Forms.Label
+        Me.CL55 = New System.Windows.Forms.Label
+        Me.CL29 = New System.Windows.Forms.Label
+        Me.CL19 = New System.Windows.Forms.Label
+        Me.CL45 = New System.Windows.Forms.Label
+        Me.CL54 = New System.Windows.Forms.Label
+        Me.CL28 = New System.Windows.Forms.Label
+        Me.CL20 = New System.Windows.Forms.Label
+        Me.CL46 = New System.Windows.Forms.Label
+        Me.CL53 = New System.Windows.Forms.Label
+        Me.CL27 = New System.Windows.Forms.Label
+        Me.CL21 = New System.Windows.Forms.Label
+        Me.CL47 = New System.Windows.Forms.Label
+        Me.CL52 = New System.Windows.Forms.Label
+        Me.CL26 = New System.Windows.Forms.Label
+        Me.CL22 = New System.Windows.Forms.Label
+        Me.CL49 = New System.Windows.Forms.Label
+        Me.CL51 = New System.Windows.Forms.Label
+        Me.CL25 = New System.Windows.Forms.Label
+        Me.CL23 = New System.Windows.Forms.Label
+        Me.CL50 = New System.Windows.Forms.Label
         Me.MasterGuild = New System.Windows.Forms.ComboBox
         Me.Label67 = New System.Windows.Forms.Label
         Me.Label68 = New System.Windows.Forms.Label
@@ -344,629 +344,629 @@ Partial Class GuildMaker
         Me.MK4.TabIndex = 512
         Me.MK4.Tag = "0"
         '
-        'GuildLabel5
-        '
-        Me.GuildLabel5.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel5.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel5.Location = New System.Drawing.Point(332, 96)
-        Me.GuildLabel5.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel5.Name = "MK5"
-        Me.GuildLabel5.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel5.TabIndex = 513
-        Me.GuildLabel5.Tag = "0"
-        '
-        'GuildLabel6
-        '
-        Me.GuildLabel6.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel6.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel6.Location = New System.Drawing.Point(340, 96)
-        Me.GuildLabel6.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel6.Name = "MK6"
-        Me.GuildLabel6.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel6.TabIndex = 514
-        Me.GuildLabel6.Tag = "0"
-        '
-        'GuildLabel7
-        '
-        Me.GuildLabel7.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel7.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel7.Location = New System.Drawing.Point(348, 96)
-        Me.GuildLabel7.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel7.Name = "MK7"
-        Me.GuildLabel7.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel7.TabIndex = 515
-        Me.GuildLabel7.Tag = "0"
-        '
-        'GuildLabel15
-        '
-        Me.GuildLabel15.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel15.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel15.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel15.Location = New System.Drawing.Point(348, 104)
-        Me.GuildLabel15.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel15.Name = "MK15"
-        Me.GuildLabel15.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel15.TabIndex = 522
-        Me.GuildLabel15.Tag = "0"
-        '
-        'GuildLabel14
-        '
-        Me.GuildLabel14.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel14.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel14.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel14.Location = New System.Drawing.Point(340, 104)
-        Me.GuildLabel14.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel14.Name = "MK14"
-        Me.GuildLabel14.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel14.TabIndex = 521
-        Me.GuildLabel14.Tag = "0"
-        '
-        'GuildLabel13
-        '
-        Me.GuildLabel13.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel13.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel13.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel13.Location = New System.Drawing.Point(332, 104)
-        Me.GuildLabel13.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel13.Name = "MK13"
-        Me.GuildLabel13.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel13.TabIndex = 520
-        Me.GuildLabel13.Tag = "0"
-        '
-        'GuildLabel12
-        '
-        Me.GuildLabel12.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel12.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel12.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel12.Location = New System.Drawing.Point(324, 104)
-        Me.GuildLabel12.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel12.Name = "MK12"
-        Me.GuildLabel12.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel12.TabIndex = 519
-        Me.GuildLabel12.Tag = "0"
-        '
-        'GuildLabel11
-        '
-        Me.GuildLabel11.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel11.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel11.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel11.Location = New System.Drawing.Point(316, 104)
-        Me.GuildLabel11.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel11.Name = "MK11"
-        Me.GuildLabel11.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel11.TabIndex = 518
-        Me.GuildLabel11.Tag = "0"
-        '
-        'GuildLabel10
-        '
-        Me.GuildLabel10.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel10.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel10.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel10.Location = New System.Drawing.Point(308, 104)
-        Me.GuildLabel10.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel10.Name = "MK10"
-        Me.GuildLabel10.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel10.TabIndex = 517
-        Me.GuildLabel10.Tag = "0"
-        '
-        'GuildLabel9
-        '
-        Me.GuildLabel9.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel9.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel9.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel9.Location = New System.Drawing.Point(300, 104)
-        Me.GuildLabel9.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel9.Name = "MK9"
-        Me.GuildLabel9.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel9.TabIndex = 516
-        Me.GuildLabel9.Tag = "0"
-        '
-        'GuildLabel23
-        '
-        Me.GuildLabel23.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel23.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel23.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel23.Location = New System.Drawing.Point(348, 112)
-        Me.GuildLabel23.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel23.Name = "MK23"
-        Me.GuildLabel23.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel23.TabIndex = 529
-        Me.GuildLabel23.Tag = "0"
-        '
-        'GuildLabel22
-        '
-        Me.GuildLabel22.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel22.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel22.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel22.Location = New System.Drawing.Point(340, 112)
-        Me.GuildLabel22.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel22.Name = "MK22"
-        Me.GuildLabel22.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel22.TabIndex = 528
-        Me.GuildLabel22.Tag = "0"
-        '
-        'GuildLabel21
-        '
-        Me.GuildLabel21.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel21.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel21.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel21.Location = New System.Drawing.Point(332, 112)
-        Me.GuildLabel21.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel21.Name = "MK21"
-        Me.GuildLabel21.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel21.TabIndex = 527
-        Me.GuildLabel21.Tag = "0"
-        '
-        'GuildLabel20
-        '
-        Me.GuildLabel20.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel20.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel20.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel20.Location = New System.Drawing.Point(324, 112)
-        Me.GuildLabel20.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel20.Name = "MK20"
-        Me.GuildLabel20.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel20.TabIndex = 526
-        Me.GuildLabel20.Tag = "0"
-        '
-        'GuildLabel19
-        '
-        Me.GuildLabel19.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel19.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel19.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel19.Location = New System.Drawing.Point(316, 112)
-        Me.GuildLabel19.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel19.Name = "MK19"
-        Me.GuildLabel19.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel19.TabIndex = 525
-        Me.GuildLabel19.Tag = "0"
-        '
-        'GuildLabel18
-        '
-        Me.GuildLabel18.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel18.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel18.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel18.Location = New System.Drawing.Point(308, 112)
-        Me.GuildLabel18.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel18.Name = "MK18"
-        Me.GuildLabel18.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel18.TabIndex = 524
-        Me.GuildLabel18.Tag = "0"
-        '
-        'GuildLabel17
-        '
-        Me.GuildLabel17.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel17.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel17.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel17.Location = New System.Drawing.Point(300, 112)
-        Me.GuildLabel17.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel17.Name = "MK17"
-        Me.GuildLabel17.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel17.TabIndex = 523
-        Me.GuildLabel17.Tag = "0"
-        '
-        'GuildLabel31
-        '
-        Me.GuildLabel31.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel31.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel31.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel31.Location = New System.Drawing.Point(348, 120)
-        Me.GuildLabel31.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel31.Name = "MK31"
-        Me.GuildLabel31.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel31.TabIndex = 536
-        Me.GuildLabel31.Tag = "0"
-        '
-        'GuildLabel30
-        '
-        Me.GuildLabel30.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel30.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel30.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel30.Location = New System.Drawing.Point(340, 120)
-        Me.GuildLabel30.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel30.Name = "MK30"
-        Me.GuildLabel30.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel30.TabIndex = 535
-        Me.GuildLabel30.Tag = "0"
-        '
-        'GuildLabel29
-        '
-        Me.GuildLabel29.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel29.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel29.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel29.Location = New System.Drawing.Point(332, 120)
-        Me.GuildLabel29.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel29.Name = "MK29"
-        Me.GuildLabel29.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel29.TabIndex = 534
-        Me.GuildLabel29.Tag = "0"
-        '
-        'GuildLabel28
-        '
-        Me.GuildLabel28.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel28.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel28.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel28.Location = New System.Drawing.Point(324, 120)
-        Me.GuildLabel28.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel28.Name = "MK28"
-        Me.GuildLabel28.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel28.TabIndex = 533
-        Me.GuildLabel28.Tag = "0"
-        '
-        'GuildLabel27
-        '
-        Me.GuildLabel27.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel27.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel27.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel27.Location = New System.Drawing.Point(316, 120)
-        Me.GuildLabel27.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel27.Name = "MK27"
-        Me.GuildLabel27.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel27.TabIndex = 532
-        Me.GuildLabel27.Tag = "0"
-        '
-        'GuildLabel26
-        '
-        Me.GuildLabel26.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel26.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel26.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel26.Location = New System.Drawing.Point(308, 120)
-        Me.GuildLabel26.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel26.Name = "MK26"
-        Me.GuildLabel26.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel26.TabIndex = 531
-        Me.GuildLabel26.Tag = "0"
-        '
-        'GuildLabel25
-        '
-        Me.GuildLabel25.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel25.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel25.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel25.Location = New System.Drawing.Point(300, 120)
-        Me.GuildLabel25.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel25.Name = "MK25"
-        Me.GuildLabel25.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel25.TabIndex = 530
-        Me.GuildLabel25.Tag = "0"
-        '
-        'GuildLabel39
-        '
-        Me.GuildLabel39.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel39.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel39.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel39.Location = New System.Drawing.Point(348, 128)
-        Me.GuildLabel39.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel39.Name = "MK39"
-        Me.GuildLabel39.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel39.TabIndex = 543
-        Me.GuildLabel39.Tag = "0"
-        '
-        'GuildLabel38
-        '
-        Me.GuildLabel38.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel38.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel38.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel38.Location = New System.Drawing.Point(340, 128)
-        Me.GuildLabel38.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel38.Name = "MK38"
-        Me.GuildLabel38.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel38.TabIndex = 542
-        Me.GuildLabel38.Tag = "0"
-        '
-        'GuildLabel37
-        '
-        Me.GuildLabel37.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel37.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel37.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel37.Location = New System.Drawing.Point(332, 128)
-        Me.GuildLabel37.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel37.Name = "MK37"
-        Me.GuildLabel37.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel37.TabIndex = 541
-        Me.GuildLabel37.Tag = "0"
-        '
-        'GuildLabel36
-        '
-        Me.GuildLabel36.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel36.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel36.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel36.Location = New System.Drawing.Point(324, 128)
-        Me.GuildLabel36.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel36.Name = "MK36"
-        Me.GuildLabel36.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel36.TabIndex = 540
-        Me.GuildLabel36.Tag = "0"
-        '
-        'GuildLabel35
-        '
-        Me.GuildLabel35.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel35.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel35.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel35.Location = New System.Drawing.Point(316, 128)
-        Me.GuildLabel35.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel35.Name = "MK35"
-        Me.GuildLabel35.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel35.TabIndex = 539
-        Me.GuildLabel35.Tag = "0"
-        '
-        'GuildLabel34
-        '
-        Me.GuildLabel34.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel34.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel34.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel34.Location = New System.Drawing.Point(308, 128)
-        Me.GuildLabel34.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel34.Name = "MK34"
-        Me.GuildLabel34.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel34.TabIndex = 538
-        Me.GuildLabel34.Tag = "0"
-        '
-        'GuildLabel33
-        '
-        Me.GuildLabel33.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel33.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel33.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel33.Location = New System.Drawing.Point(300, 128)
-        Me.GuildLabel33.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel33.Name = "MK33"
-        Me.GuildLabel33.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel33.TabIndex = 537
-        Me.GuildLabel33.Tag = "0"
-        '
-        'GuildLabel47
-        '
-        Me.GuildLabel47.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel47.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel47.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel47.Location = New System.Drawing.Point(348, 136)
-        Me.GuildLabel47.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel47.Name = "MK47"
-        Me.GuildLabel47.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel47.TabIndex = 550
-        Me.GuildLabel47.Tag = "0"
-        '
-        'GuildLabel46
-        '
-        Me.GuildLabel46.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel46.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel46.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel46.Location = New System.Drawing.Point(340, 136)
-        Me.GuildLabel46.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel46.Name = "MK46"
-        Me.GuildLabel46.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel46.TabIndex = 549
-        Me.GuildLabel46.Tag = "0"
-        '
-        'GuildLabel45
-        '
-        Me.GuildLabel45.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel45.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel45.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel45.Location = New System.Drawing.Point(332, 136)
-        Me.GuildLabel45.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel45.Name = "MK45"
-        Me.GuildLabel45.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel45.TabIndex = 548
-        Me.GuildLabel45.Tag = "0"
-        '
-        'GuildLabel44
-        '
-        Me.GuildLabel44.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel44.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel44.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel44.Location = New System.Drawing.Point(324, 136)
-        Me.GuildLabel44.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel44.Name = "MK44"
-        Me.GuildLabel44.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel44.TabIndex = 547
-        Me.GuildLabel44.Tag = "0"
-        '
-        'GuildLabel43
-        '
-        Me.GuildLabel43.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel43.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel43.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel43.Location = New System.Drawing.Point(316, 136)
-        Me.GuildLabel43.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel43.Name = "MK43"
-        Me.GuildLabel43.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel43.TabIndex = 546
-        Me.GuildLabel43.Tag = "0"
-        '
-        'GuildLabel42
-        '
-        Me.GuildLabel42.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel42.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel42.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel42.Location = New System.Drawing.Point(308, 136)
-        Me.GuildLabel42.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel42.Name = "MK42"
-        Me.GuildLabel42.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel42.TabIndex = 545
-        Me.GuildLabel42.Tag = "0"
-        '
-        'GuildLabel41
-        '
-        Me.GuildLabel41.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel41.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel41.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel41.Location = New System.Drawing.Point(300, 136)
-        Me.GuildLabel41.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel41.Name = "MK41"
-        Me.GuildLabel41.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel41.TabIndex = 544
-        Me.GuildLabel41.Tag = "0"
-        '
-        'GuildLabel55
-        '
-        Me.GuildLabel55.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel55.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel55.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel55.Location = New System.Drawing.Point(348, 144)
-        Me.GuildLabel55.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel55.Name = "MK55"
-        Me.GuildLabel55.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel55.TabIndex = 557
-        Me.GuildLabel55.Tag = "0"
-        '
-        'GuildLabel54
-        '
-        Me.GuildLabel54.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel54.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel54.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel54.Location = New System.Drawing.Point(340, 144)
-        Me.GuildLabel54.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel54.Name = "MK54"
-        Me.GuildLabel54.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel54.TabIndex = 556
-        Me.GuildLabel54.Tag = "0"
-        '
-        'GuildLabel53
-        '
-        Me.GuildLabel53.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel53.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel53.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel53.Location = New System.Drawing.Point(332, 144)
-        Me.GuildLabel53.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel53.Name = "MK53"
-        Me.GuildLabel53.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel53.TabIndex = 555
-        Me.GuildLabel53.Tag = "0"
-        '
-        'GuildLabel52
-        '
-        Me.GuildLabel52.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel52.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel52.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel52.Location = New System.Drawing.Point(324, 144)
-        Me.GuildLabel52.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel52.Name = "MK52"
-        Me.GuildLabel52.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel52.TabIndex = 554
-        Me.GuildLabel52.Tag = "0"
-        '
-        'GuildLabel51
-        '
-        Me.GuildLabel51.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel51.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel51.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel51.Location = New System.Drawing.Point(316, 144)
-        Me.GuildLabel51.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel51.Name = "MK51"
-        Me.GuildLabel51.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel51.TabIndex = 553
-        Me.GuildLabel51.Tag = "0"
-        '
-        'GuildLabel50
-        '
-        Me.GuildLabel50.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel50.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel50.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel50.Location = New System.Drawing.Point(308, 144)
-        Me.GuildLabel50.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel50.Name = "MK50"
-        Me.GuildLabel50.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel50.TabIndex = 552
-        Me.GuildLabel50.Tag = "0"
-        '
-        'GuildLabel49
-        '
-        Me.GuildLabel49.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel49.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel49.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel49.Location = New System.Drawing.Point(300, 144)
-        Me.GuildLabel49.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel49.Name = "MK49"
-        Me.GuildLabel49.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel49.TabIndex = 551
-        Me.GuildLabel49.Tag = "0"
-        '
-        'GuildLabel63
-        '
-        Me.GuildLabel63.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel63.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel63.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel63.Location = New System.Drawing.Point(348, 152)
-        Me.GuildLabel63.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel63.Name = "MK63"
-        Me.GuildLabel63.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel63.TabIndex = 564
-        Me.GuildLabel63.Tag = "0"
-        '
-        'GuildLabel62
-        '
-        Me.GuildLabel62.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel62.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel62.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel62.Location = New System.Drawing.Point(340, 152)
-        Me.GuildLabel62.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel62.Name = "MK62"
-        Me.GuildLabel62.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel62.TabIndex = 563
-        Me.GuildLabel62.Tag = "0"
-        '
-        'GuildLabel61
-        '
-        Me.GuildLabel61.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel61.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel61.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel61.Location = New System.Drawing.Point(332, 152)
-        Me.GuildLabel61.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel61.Name = "MK61"
-        Me.GuildLabel61.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel61.TabIndex = 562
-        Me.GuildLabel61.Tag = "0"
-        '
-        'GuildLabel60
-        '
-        Me.GuildLabel60.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel60.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel60.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel60.Location = New System.Drawing.Point(324, 152)
-        Me.GuildLabel60.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel60.Name = "MK60"
-        Me.GuildLabel60.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel60.TabIndex = 561
-        Me.GuildLabel60.Tag = "0"
-        '
-        'GuildLabel59
-        '
-        Me.GuildLabel59.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel59.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel59.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel59.Location = New System.Drawing.Point(316, 152)
-        Me.GuildLabel59.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel59.Name = "MK59"
-        Me.GuildLabel59.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel59.TabIndex = 560
-        Me.GuildLabel59.Tag = "0"
-        '
-        'GuildLabel58
-        '
-        Me.GuildLabel58.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel58.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel58.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel58.Location = New System.Drawing.Point(308, 152)
-        Me.GuildLabel58.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel58.Name = "MK58"
-        Me.GuildLabel58.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel58.TabIndex = 559
-        Me.GuildLabel58.Tag = "0"
-        '
-        'GuildLabel57
-        '
-        Me.GuildLabel57.BackColor = System.Drawing.Color.Transparent
-        Me.GuildLabel57.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.GuildLabel57.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GuildLabel57.Location = New System.Drawing.Point(300, 152)
-        Me.GuildLabel57.Margin = New System.Windows.Forms.Padding(0)
-        Me.GuildLabel57.Name = "MK57"
-        Me.GuildLabel57.Size = New System.Drawing.Size(9, 9)
-        Me.GuildLabel57.TabIndex = 558
-        Me.GuildLabel57.Tag = "0"
+        'MK5
+        '
+        Me.MK5.BackColor = System.Drawing.Color.Transparent
+        Me.MK5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK5.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK5.Location = New System.Drawing.Point(332, 96)
+        Me.MK5.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK5.Name = "MK5"
+        Me.MK5.Size = New System.Drawing.Size(9, 9)
+        Me.MK5.TabIndex = 513
+        Me.MK5.Tag = "0"
+        '
+        'MK6
+        '
+        Me.MK6.BackColor = System.Drawing.Color.Transparent
+        Me.MK6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK6.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK6.Location = New System.Drawing.Point(340, 96)
+        Me.MK6.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK6.Name = "MK6"
+        Me.MK6.Size = New System.Drawing.Size(9, 9)
+        Me.MK6.TabIndex = 514
+        Me.MK6.Tag = "0"
+        '
+        'MK7
+        '
+        Me.MK7.BackColor = System.Drawing.Color.Transparent
+        Me.MK7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK7.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK7.Location = New System.Drawing.Point(348, 96)
+        Me.MK7.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK7.Name = "MK7"
+        Me.MK7.Size = New System.Drawing.Size(9, 9)
+        Me.MK7.TabIndex = 515
+        Me.MK7.Tag = "0"
+        '
+        'MK15
+        '
+        Me.MK15.BackColor = System.Drawing.Color.Transparent
+        Me.MK15.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK15.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK15.Location = New System.Drawing.Point(348, 104)
+        Me.MK15.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK15.Name = "MK15"
+        Me.MK15.Size = New System.Drawing.Size(9, 9)
+        Me.MK15.TabIndex = 522
+        Me.MK15.Tag = "0"
+        '
+        'MK14
+        '
+        Me.MK14.BackColor = System.Drawing.Color.Transparent
+        Me.MK14.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK14.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK14.Location = New System.Drawing.Point(340, 104)
+        Me.MK14.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK14.Name = "MK14"
+        Me.MK14.Size = New System.Drawing.Size(9, 9)
+        Me.MK14.TabIndex = 521
+        Me.MK14.Tag = "0"
+        '
+        'MK13
+        '
+        Me.MK13.BackColor = System.Drawing.Color.Transparent
+        Me.MK13.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK13.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK13.Location = New System.Drawing.Point(332, 104)
+        Me.MK13.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK13.Name = "MK13"
+        Me.MK13.Size = New System.Drawing.Size(9, 9)
+        Me.MK13.TabIndex = 520
+        Me.MK13.Tag = "0"
+        '
+        'MK12
+        '
+        Me.MK12.BackColor = System.Drawing.Color.Transparent
+        Me.MK12.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK12.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK12.Location = New System.Drawing.Point(324, 104)
+        Me.MK12.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK12.Name = "MK12"
+        Me.MK12.Size = New System.Drawing.Size(9, 9)
+        Me.MK12.TabIndex = 519
+        Me.MK12.Tag = "0"
+        '
+        'MK11
+        '
+        Me.MK11.BackColor = System.Drawing.Color.Transparent
+        Me.MK11.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK11.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK11.Location = New System.Drawing.Point(316, 104)
+        Me.MK11.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK11.Name = "MK11"
+        Me.MK11.Size = New System.Drawing.Size(9, 9)
+        Me.MK11.TabIndex = 518
+        Me.MK11.Tag = "0"
+        '
+        'MK10
+        '
+        Me.MK10.BackColor = System.Drawing.Color.Transparent
+        Me.MK10.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK10.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK10.Location = New System.Drawing.Point(308, 104)
+        Me.MK10.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK10.Name = "MK10"
+        Me.MK10.Size = New System.Drawing.Size(9, 9)
+        Me.MK10.TabIndex = 517
+        Me.MK10.Tag = "0"
+        '
+        'MK9
+        '
+        Me.MK9.BackColor = System.Drawing.Color.Transparent
+        Me.MK9.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK9.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK9.Location = New System.Drawing.Point(300, 104)
+        Me.MK9.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK9.Name = "MK9"
+        Me.MK9.Size = New System.Drawing.Size(9, 9)
+        Me.MK9.TabIndex = 516
+        Me.MK9.Tag = "0"
+        '
+        'MK23
+        '
+        Me.MK23.BackColor = System.Drawing.Color.Transparent
+        Me.MK23.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK23.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK23.Location = New System.Drawing.Point(348, 112)
+        Me.MK23.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK23.Name = "MK23"
+        Me.MK23.Size = New System.Drawing.Size(9, 9)
+        Me.MK23.TabIndex = 529
+        Me.MK23.Tag = "0"
+        '
+        'MK22
+        '
+        Me.MK22.BackColor = System.Drawing.Color.Transparent
+        Me.MK22.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK22.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK22.Location = New System.Drawing.Point(340, 112)
+        Me.MK22.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK22.Name = "MK22"
+        Me.MK22.Size = New System.Drawing.Size(9, 9)
+        Me.MK22.TabIndex = 528
+        Me.MK22.Tag = "0"
+        '
+        'MK21
+        '
+        Me.MK21.BackColor = System.Drawing.Color.Transparent
+        Me.MK21.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK21.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK21.Location = New System.Drawing.Point(332, 112)
+        Me.MK21.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK21.Name = "MK21"
+        Me.MK21.Size = New System.Drawing.Size(9, 9)
+        Me.MK21.TabIndex = 527
+        Me.MK21.Tag = "0"
+        '
+        'MK20
+        '
+        Me.MK20.BackColor = System.Drawing.Color.Transparent
+        Me.MK20.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK20.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK20.Location = New System.Drawing.Point(324, 112)
+        Me.MK20.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK20.Name = "MK20"
+        Me.MK20.Size = New System.Drawing.Size(9, 9)
+        Me.MK20.TabIndex = 526
+        Me.MK20.Tag = "0"
+        '
+        'MK19
+        '
+        Me.MK19.BackColor = System.Drawing.Color.Transparent
+        Me.MK19.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK19.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK19.Location = New System.Drawing.Point(316, 112)
+        Me.MK19.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK19.Name = "MK19"
+        Me.MK19.Size = New System.Drawing.Size(9, 9)
+        Me.MK19.TabIndex = 525
+        Me.MK19.Tag = "0"
+        '
+        'MK18
+        '
+        Me.MK18.BackColor = System.Drawing.Color.Transparent
+        Me.MK18.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK18.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK18.Location = New System.Drawing.Point(308, 112)
+        Me.MK18.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK18.Name = "MK18"
+        Me.MK18.Size = New System.Drawing.Size(9, 9)
+        Me.MK18.TabIndex = 524
+        Me.MK18.Tag = "0"
+        '
+        'MK17
+        '
+        Me.MK17.BackColor = System.Drawing.Color.Transparent
+        Me.MK17.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK17.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK17.Location = New System.Drawing.Point(300, 112)
+        Me.MK17.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK17.Name = "MK17"
+        Me.MK17.Size = New System.Drawing.Size(9, 9)
+        Me.MK17.TabIndex = 523
+        Me.MK17.Tag = "0"
+        '
+        'MK31
+        '
+        Me.MK31.BackColor = System.Drawing.Color.Transparent
+        Me.MK31.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK31.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK31.Location = New System.Drawing.Point(348, 120)
+        Me.MK31.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK31.Name = "MK31"
+        Me.MK31.Size = New System.Drawing.Size(9, 9)
+        Me.MK31.TabIndex = 536
+        Me.MK31.Tag = "0"
+        '
+        'MK30
+        '
+        Me.MK30.BackColor = System.Drawing.Color.Transparent
+        Me.MK30.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK30.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK30.Location = New System.Drawing.Point(340, 120)
+        Me.MK30.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK30.Name = "MK30"
+        Me.MK30.Size = New System.Drawing.Size(9, 9)
+        Me.MK30.TabIndex = 535
+        Me.MK30.Tag = "0"
+        '
+        'MK29
+        '
+        Me.MK29.BackColor = System.Drawing.Color.Transparent
+        Me.MK29.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK29.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK29.Location = New System.Drawing.Point(332, 120)
+        Me.MK29.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK29.Name = "MK29"
+        Me.MK29.Size = New System.Drawing.Size(9, 9)
+        Me.MK29.TabIndex = 534
+        Me.MK29.Tag = "0"
+        '
+        'MK28
+        '
+        Me.MK28.BackColor = System.Drawing.Color.Transparent
+        Me.MK28.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK28.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK28.Location = New System.Drawing.Point(324, 120)
+        Me.MK28.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK28.Name = "MK28"
+        Me.MK28.Size = New System.Drawing.Size(9, 9)
+        Me.MK28.TabIndex = 533
+        Me.MK28.Tag = "0"
+        '
+        'MK27
+        '
+        Me.MK27.BackColor = System.Drawing.Color.Transparent
+        Me.MK27.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK27.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK27.Location = New System.Drawing.Point(316, 120)
+        Me.MK27.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK27.Name = "MK27"
+        Me.MK27.Size = New System.Drawing.Size(9, 9)
+        Me.MK27.TabIndex = 532
+        Me.MK27.Tag = "0"
+        '
+        'MK26
+        '
+        Me.MK26.BackColor = System.Drawing.Color.Transparent
+        Me.MK26.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK26.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK26.Location = New System.Drawing.Point(308, 120)
+        Me.MK26.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK26.Name = "MK26"
+        Me.MK26.Size = New System.Drawing.Size(9, 9)
+        Me.MK26.TabIndex = 531
+        Me.MK26.Tag = "0"
+        '
+        'MK25
+        '
+        Me.MK25.BackColor = System.Drawing.Color.Transparent
+        Me.MK25.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK25.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK25.Location = New System.Drawing.Point(300, 120)
+        Me.MK25.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK25.Name = "MK25"
+        Me.MK25.Size = New System.Drawing.Size(9, 9)
+        Me.MK25.TabIndex = 530
+        Me.MK25.Tag = "0"
+        '
+        'MK39
+        '
+        Me.MK39.BackColor = System.Drawing.Color.Transparent
+        Me.MK39.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK39.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK39.Location = New System.Drawing.Point(348, 128)
+        Me.MK39.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK39.Name = "MK39"
+        Me.MK39.Size = New System.Drawing.Size(9, 9)
+        Me.MK39.TabIndex = 543
+        Me.MK39.Tag = "0"
+        '
+        'MK38
+        '
+        Me.MK38.BackColor = System.Drawing.Color.Transparent
+        Me.MK38.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK38.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK38.Location = New System.Drawing.Point(340, 128)
+        Me.MK38.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK38.Name = "MK38"
+        Me.MK38.Size = New System.Drawing.Size(9, 9)
+        Me.MK38.TabIndex = 542
+        Me.MK38.Tag = "0"
+        '
+        'MK37
+        '
+        Me.MK37.BackColor = System.Drawing.Color.Transparent
+        Me.MK37.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK37.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK37.Location = New System.Drawing.Point(332, 128)
+        Me.MK37.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK37.Name = "MK37"
+        Me.MK37.Size = New System.Drawing.Size(9, 9)
+        Me.MK37.TabIndex = 541
+        Me.MK37.Tag = "0"
+        '
+        'MK36
+        '
+        Me.MK36.BackColor = System.Drawing.Color.Transparent
+        Me.MK36.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK36.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK36.Location = New System.Drawing.Point(324, 128)
+        Me.MK36.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK36.Name = "MK36"
+        Me.MK36.Size = New System.Drawing.Size(9, 9)
+        Me.MK36.TabIndex = 540
+        Me.MK36.Tag = "0"
+        '
+        'MK35
+        '
+        Me.MK35.BackColor = System.Drawing.Color.Transparent
+        Me.MK35.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK35.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK35.Location = New System.Drawing.Point(316, 128)
+        Me.MK35.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK35.Name = "MK35"
+        Me.MK35.Size = New System.Drawing.Size(9, 9)
+        Me.MK35.TabIndex = 539
+        Me.MK35.Tag = "0"
+        '
+        'MK34
+        '
+        Me.MK34.BackColor = System.Drawing.Color.Transparent
+        Me.MK34.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK34.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK34.Location = New System.Drawing.Point(308, 128)
+        Me.MK34.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK34.Name = "MK34"
+        Me.MK34.Size = New System.Drawing.Size(9, 9)
+        Me.MK34.TabIndex = 538
+        Me.MK34.Tag = "0"
+        '
+        'MK33
+        '
+        Me.MK33.BackColor = System.Drawing.Color.Transparent
+        Me.MK33.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK33.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK33.Location = New System.Drawing.Point(300, 128)
+        Me.MK33.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK33.Name = "MK33"
+        Me.MK33.Size = New System.Drawing.Size(9, 9)
+        Me.MK33.TabIndex = 537
+        Me.MK33.Tag = "0"
+        '
+        'MK47
+        '
+        Me.MK47.BackColor = System.Drawing.Color.Transparent
+        Me.MK47.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK47.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK47.Location = New System.Drawing.Point(348, 136)
+        Me.MK47.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK47.Name = "MK47"
+        Me.MK47.Size = New System.Drawing.Size(9, 9)
+        Me.MK47.TabIndex = 550
+        Me.MK47.Tag = "0"
+        '
+        'MK46
+        '
+        Me.MK46.BackColor = System.Drawing.Color.Transparent
+        Me.MK46.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK46.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK46.Location = New System.Drawing.Point(340, 136)
+        Me.MK46.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK46.Name = "MK46"
+        Me.MK46.Size = New System.Drawing.Size(9, 9)
+        Me.MK46.TabIndex = 549
+        Me.MK46.Tag = "0"
+        '
+        'MK45
+        '
+        Me.MK45.BackColor = System.Drawing.Color.Transparent
+        Me.MK45.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK45.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK45.Location = New System.Drawing.Point(332, 136)
+        Me.MK45.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK45.Name = "MK45"
+        Me.MK45.Size = New System.Drawing.Size(9, 9)
+        Me.MK45.TabIndex = 548
+        Me.MK45.Tag = "0"
+        '
+        'MK44
+        '
+        Me.MK44.BackColor = System.Drawing.Color.Transparent
+        Me.MK44.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK44.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK44.Location = New System.Drawing.Point(324, 136)
+        Me.MK44.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK44.Name = "MK44"
+        Me.MK44.Size = New System.Drawing.Size(9, 9)
+        Me.MK44.TabIndex = 547
+        Me.MK44.Tag = "0"
+        '
+        'MK43
+        '
+        Me.MK43.BackColor = System.Drawing.Color.Transparent
+        Me.MK43.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK43.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK43.Location = New System.Drawing.Point(316, 136)
+        Me.MK43.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK43.Name = "MK43"
+        Me.MK43.Size = New System.Drawing.Size(9, 9)
+        Me.MK43.TabIndex = 546
+        Me.MK43.Tag = "0"
+        '
+        'MK42
+        '
+        Me.MK42.BackColor = System.Drawing.Color.Transparent
+        Me.MK42.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK42.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK42.Location = New System.Drawing.Point(308, 136)
+        Me.MK42.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK42.Name = "MK42"
+        Me.MK42.Size = New System.Drawing.Size(9, 9)
+        Me.MK42.TabIndex = 545
+        Me.MK42.Tag = "0"
+        '
+        'MK41
+        '
+        Me.MK41.BackColor = System.Drawing.Color.Transparent
+        Me.MK41.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK41.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK41.Location = New System.Drawing.Point(300, 136)
+        Me.MK41.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK41.Name = "MK41"
+        Me.MK41.Size = New System.Drawing.Size(9, 9)
+        Me.MK41.TabIndex = 544
+        Me.MK41.Tag = "0"
+        '
+        'MK55
+        '
+        Me.MK55.BackColor = System.Drawing.Color.Transparent
+        Me.MK55.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK55.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK55.Location = New System.Drawing.Point(348, 144)
+        Me.MK55.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK55.Name = "MK55"
+        Me.MK55.Size = New System.Drawing.Size(9, 9)
+        Me.MK55.TabIndex = 557
+        Me.MK55.Tag = "0"
+        '
+        'MK54
+        '
+        Me.MK54.BackColor = System.Drawing.Color.Transparent
+        Me.MK54.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK54.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK54.Location = New System.Drawing.Point(340, 144)
+        Me.MK54.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK54.Name = "MK54"
+        Me.MK54.Size = New System.Drawing.Size(9, 9)
+        Me.MK54.TabIndex = 556
+        Me.MK54.Tag = "0"
+        '
+        'MK53
+        '
+        Me.MK53.BackColor = System.Drawing.Color.Transparent
+        Me.MK53.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK53.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK53.Location = New System.Drawing.Point(332, 144)
+        Me.MK53.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK53.Name = "MK53"
+        Me.MK53.Size = New System.Drawing.Size(9, 9)
+        Me.MK53.TabIndex = 555
+        Me.MK53.Tag = "0"
+        '
+        'MK52
+        '
+        Me.MK52.BackColor = System.Drawing.Color.Transparent
+        Me.MK52.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK52.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK52.Location = New System.Drawing.Point(324, 144)
+        Me.MK52.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK52.Name = "MK52"
+        Me.MK52.Size = New System.Drawing.Size(9, 9)
+        Me.MK52.TabIndex = 554
+        Me.MK52.Tag = "0"
+        '
+        'MK51
+        '
+        Me.MK51.BackColor = System.Drawing.Color.Transparent
+        Me.MK51.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK51.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK51.Location = New System.Drawing.Point(316, 144)
+        Me.MK51.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK51.Name = "MK51"
+        Me.MK51.Size = New System.Drawing.Size(9, 9)
+        Me.MK51.TabIndex = 553
+        Me.MK51.Tag = "0"
+        '
+        'MK50
+        '
+        Me.MK50.BackColor = System.Drawing.Color.Transparent
+        Me.MK50.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK50.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK50.Location = New System.Drawing.Point(308, 144)
+        Me.MK50.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK50.Name = "MK50"
+        Me.MK50.Size = New System.Drawing.Size(9, 9)
+        Me.MK50.TabIndex = 552
+        Me.MK50.Tag = "0"
+        '
+        'MK49
+        '
+        Me.MK49.BackColor = System.Drawing.Color.Transparent
+        Me.MK49.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK49.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK49.Location = New System.Drawing.Point(300, 144)
+        Me.MK49.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK49.Name = "MK49"
+        Me.MK49.Size = New System.Drawing.Size(9, 9)
+        Me.MK49.TabIndex = 551
+        Me.MK49.Tag = "0"
+        '
+        'MK63
+        '
+        Me.MK63.BackColor = System.Drawing.Color.Transparent
+        Me.MK63.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK63.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK63.Location = New System.Drawing.Point(348, 152)
+        Me.MK63.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK63.Name = "MK63"
+        Me.MK63.Size = New System.Drawing.Size(9, 9)
+        Me.MK63.TabIndex = 564
+        Me.MK63.Tag = "0"
+        '
+        'MK62
+        '
+        Me.MK62.BackColor = System.Drawing.Color.Transparent
+        Me.MK62.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK62.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK62.Location = New System.Drawing.Point(340, 152)
+        Me.MK62.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK62.Name = "MK62"
+        Me.MK62.Size = New System.Drawing.Size(9, 9)
+        Me.MK62.TabIndex = 563
+        Me.MK62.Tag = "0"
+        '
+        'MK61
+        '
+        Me.MK61.BackColor = System.Drawing.Color.Transparent
+        Me.MK61.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK61.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK61.Location = New System.Drawing.Point(332, 152)
+        Me.MK61.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK61.Name = "MK61"
+        Me.MK61.Size = New System.Drawing.Size(9, 9)
+        Me.MK61.TabIndex = 562
+        Me.MK61.Tag = "0"
+        '
+        'MK60
+        '
+        Me.MK60.BackColor = System.Drawing.Color.Transparent
+        Me.MK60.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK60.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK60.Location = New System.Drawing.Point(324, 152)
+        Me.MK60.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK60.Name = "MK60"
+        Me.MK60.Size = New System.Drawing.Size(9, 9)
+        Me.MK60.TabIndex = 561
+        Me.MK60.Tag = "0"
+        '
+        'MK59
+        '
+        Me.MK59.BackColor = System.Drawing.Color.Transparent
+        Me.MK59.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK59.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK59.Location = New System.Drawing.Point(316, 152)
+        Me.MK59.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK59.Name = "MK59"
+        Me.MK59.Size = New System.Drawing.Size(9, 9)
+        Me.MK59.TabIndex = 560
+        Me.MK59.Tag = "0"
+        '
+        'MK58
+        '
+        Me.MK58.BackColor = System.Drawing.Color.Transparent
+        Me.MK58.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK58.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK58.Location = New System.Drawing.Point(308, 152)
+        Me.MK58.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK58.Name = "MK58"
+        Me.MK58.Size = New System.Drawing.Size(9, 9)
+        Me.MK58.TabIndex = 559
+        Me.MK58.Tag = "0"
+        '
+        'MK57
+        '
+        Me.MK57.BackColor = System.Drawing.Color.Transparent
+        Me.MK57.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.MK57.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MK57.Location = New System.Drawing.Point(300, 152)
+        Me.MK57.Margin = New System.Windows.Forms.Padding(0)
+        Me.MK57.Name = "MK57"
+        Me.MK57.Size = New System.Drawing.Size(9, 9)
+        Me.MK57.TabIndex = 558
+        Me.MK57.Tag = "0"
         '
         'MK64
         '
@@ -1600,365 +1600,365 @@ Partial Class GuildMaker
         Me.CL33.TabIndex = 617
         Me.CL33.Tag = "0"
         '
-        'PaletteSlot15
+        'CL15
         '
-        Me.PaletteSlot15.BackColor = System.Drawing.Color.Transparent
-        Me.PaletteSlot15.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PaletteSlot15.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PaletteSlot15.Location = New System.Drawing.Point(293, 339)
-        Me.PaletteSlot15.Margin = New System.Windows.Forms.Padding(0)
-        Me.PaletteSlot15.Name = "CL15"
-        Me.PaletteSlot15.Size = New System.Drawing.Size(9, 9)
-        Me.PaletteSlot15.TabIndex = 602
-        Me.PaletteSlot15.Tag = "0"
+        Me.CL15.BackColor = System.Drawing.Color.Transparent
+        Me.CL15.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.CL15.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CL15.Location = New System.Drawing.Point(293, 339)
+        Me.CL15.Margin = New System.Windows.Forms.Padding(0)
+        Me.CL15.Name = "CL15"
+        Me.CL15.Size = New System.Drawing.Size(9, 9)
+        Me.CL15.TabIndex = 602
+        Me.CL15.Tag = "0"
         '
-        'PaletteSlot42
+        'CL42
         '
-        Me.PaletteSlot42.BackColor = System.Drawing.Color.Transparent
-        Me.PaletteSlot42.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PaletteSlot42.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PaletteSlot42.Location = New System.Drawing.Point(253, 371)
-        Me.PaletteSlot42.Margin = New System.Windows.Forms.Padding(0)
-        Me.PaletteSlot42.Name = "CL42"
-        Me.PaletteSlot42.Size = New System.Drawing.Size(9, 9)
-        Me.PaletteSlot42.TabIndex = 625
-        Me.PaletteSlot42.Tag = "0"
+        Me.CL42.BackColor = System.Drawing.Color.Transparent
+        Me.CL42.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.CL42.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CL42.Location = New System.Drawing.Point(253, 371)
+        Me.CL42.Margin = New System.Windows.Forms.Padding(0)
+        Me.CL42.Name = "CL42"
+        Me.CL42.Size = New System.Drawing.Size(9, 9)
+        Me.CL42.TabIndex = 625
+        Me.CL42.Tag = "0"
         '
-        'PaletteSlot58
+        'CL58
         '
-        Me.PaletteSlot58.BackColor = System.Drawing.Color.Transparent
-        Me.PaletteSlot58.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PaletteSlot58.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PaletteSlot58.Location = New System.Drawing.Point(253, 387)
-        Me.PaletteSlot58.Margin = New System.Windows.Forms.Padding(0)
-        Me.PaletteSlot58.Name = "CL58"
-        Me.PaletteSlot58.Size = New System.Drawing.Size(9, 9)
-        Me.PaletteSlot58.TabIndex = 639
-        Me.PaletteSlot58.Tag = "0"
+        Me.CL58.BackColor = System.Drawing.Color.Transparent
+        Me.CL58.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.CL58.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CL58.Location = New System.Drawing.Point(253, 387)
+        Me.CL58.Margin = New System.Windows.Forms.Padding(0)
+        Me.CL58.Name = "CL58"
+        Me.CL58.Size = New System.Drawing.Size(9, 9)
+        Me.CL58.TabIndex = 639
+        Me.CL58.Tag = "0"
         '
-        'PaletteSlot31
+        'CL31
         '
-        Me.PaletteSlot31.BackColor = System.Drawing.Color.Transparent
-        Me.PaletteSlot31.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PaletteSlot31.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PaletteSlot31.Location = New System.Drawing.Point(293, 355)
-        Me.PaletteSlot31.Margin = New System.Windows.Forms.Padding(0)
-        Me.PaletteSlot31.Name = "CL31"
-        Me.PaletteSlot31.Size = New System.Drawing.Size(9, 9)
-        Me.PaletteSlot31.TabIndex = 616
-        Me.PaletteSlot31.Tag = "0"
+        Me.CL31.BackColor = System.Drawing.Color.Transparent
+        Me.CL31.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.CL31.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CL31.Location = New System.Drawing.Point(293, 355)
+        Me.CL31.Margin = New System.Windows.Forms.Padding(0)
+        Me.CL31.Name = "CL31"
+        Me.CL31.Size = New System.Drawing.Size(9, 9)
+        Me.CL31.TabIndex = 616
+        Me.CL31.Tag = "0"
         '
-        'PaletteSlot17
+        'CL17
         '
-        Me.PaletteSlot17.BackColor = System.Drawing.Color.Transparent
-        Me.PaletteSlot17.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PaletteSlot17.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PaletteSlot17.Location = New System.Drawing.Point(245, 347)
-        Me.PaletteSlot17.Margin = New System.Windows.Forms.Padding(0)
-        Me.PaletteSlot17.Name = "CL17"
-        Me.PaletteSlot17.Size = New System.Drawing.Size(9, 9)
-        Me.PaletteSlot17.TabIndex = 603
-        Me.PaletteSlot17.Tag = "0"
+        Me.CL17.BackColor = System.Drawing.Color.Transparent
+        Me.CL17.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.CL17.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CL17.Location = New System.Drawing.Point(245, 347)
+        Me.CL17.Margin = New System.Windows.Forms.Padding(0)
+        Me.CL17.Name = "CL17"
+        Me.CL17.Size = New System.Drawing.Size(9, 9)
+        Me.CL17.TabIndex = 603
+        Me.CL17.Tag = "0"
         '
-        'PaletteSlot43
+        'CL43
         '
-        Me.PaletteSlot43.BackColor = System.Drawing.Color.Transparent
-        Me.PaletteSlot43.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PaletteSlot43.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PaletteSlot43.Location = New System.Drawing.Point(261, 371)
-        Me.PaletteSlot43.Margin = New System.Windows.Forms.Padding(0)
-        Me.PaletteSlot43.Name = "CL43"
-        Me.PaletteSlot43.Size = New System.Drawing.Size(9, 9)
-        Me.PaletteSlot43.TabIndex = 626
-        Me.PaletteSlot43.Tag = "0"
+        Me.CL43.BackColor = System.Drawing.Color.Transparent
+        Me.CL43.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.CL43.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CL43.Location = New System.Drawing.Point(261, 371)
+        Me.CL43.Margin = New System.Windows.Forms.Padding(0)
+        Me.CL43.Name = "CL43"
+        Me.CL43.Size = New System.Drawing.Size(9, 9)
+        Me.CL43.TabIndex = 626
+        Me.CL43.Tag = "0"
         '
-        'PaletteSlot57
+        'CL57
         '
-        Me.PaletteSlot57.BackColor = System.Drawing.Color.Transparent
-        Me.PaletteSlot57.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PaletteSlot57.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PaletteSlot57.Location = New System.Drawing.Point(245, 387)
-        Me.PaletteSlot57.Margin = New System.Windows.Forms.Padding(0)
-        Me.PaletteSlot57.Name = "CL57"
-        Me.PaletteSlot57.Size = New System.Drawing.Size(9, 9)
-        Me.PaletteSlot57.TabIndex = 638
-        Me.PaletteSlot57.Tag = "0"
+        Me.CL57.BackColor = System.Drawing.Color.Transparent
+        Me.CL57.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.CL57.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CL57.Location = New System.Drawing.Point(245, 387)
+        Me.CL57.Margin = New System.Windows.Forms.Padding(0)
+        Me.CL57.Name = "CL57"
+        Me.CL57.Size = New System.Drawing.Size(9, 9)
+        Me.CL57.TabIndex = 638
+        Me.CL57.Tag = "0"
         '
-        'PaletteSlot30
+        'CL30
         '
-        Me.PaletteSlot30.BackColor = System.Drawing.Color.Transparent
-        Me.PaletteSlot30.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PaletteSlot30.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PaletteSlot30.Location = New System.Drawing.Point(285, 355)
-        Me.PaletteSlot30.Margin = New System.Windows.Forms.Padding(0)
-        Me.PaletteSlot30.Name = "CL30"
-        Me.PaletteSlot30.Size = New System.Drawing.Size(9, 9)
-        Me.PaletteSlot30.TabIndex = 615
-        Me.PaletteSlot30.Tag = "0"
+        Me.CL30.BackColor = System.Drawing.Color.Transparent
+        Me.CL30.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.CL30.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CL30.Location = New System.Drawing.Point(285, 355)
+        Me.CL30.Margin = New System.Windows.Forms.Padding(0)
+        Me.CL30.Name = "CL30"
+        Me.CL30.Size = New System.Drawing.Size(9, 9)
+        Me.CL30.TabIndex = 615
+        Me.CL30.Tag = "0"
         '
-        'PaletteSlot18
+        'CL18
         '
-        Me.PaletteSlot18.BackColor = System.Drawing.Color.Transparent
-        Me.PaletteSlot18.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PaletteSlot18.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PaletteSlot18.Location = New System.Drawing.Point(253, 347)
-        Me.PaletteSlot18.Margin = New System.Windows.Forms.Padding(0)
-        Me.PaletteSlot18.Name = "CL18"
-        Me.PaletteSlot18.Size = New System.Drawing.Size(9, 9)
-        Me.PaletteSlot18.TabIndex = 604
-        Me.PaletteSlot18.Tag = "0"
+        Me.CL18.BackColor = System.Drawing.Color.Transparent
+        Me.CL18.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.CL18.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CL18.Location = New System.Drawing.Point(253, 347)
+        Me.CL18.Margin = New System.Windows.Forms.Padding(0)
+        Me.CL18.Name = "CL18"
+        Me.CL18.Size = New System.Drawing.Size(9, 9)
+        Me.CL18.TabIndex = 604
+        Me.CL18.Tag = "0"
         '
-        'PaletteSlot44
+        'CL44
         '
-        Me.PaletteSlot44.BackColor = System.Drawing.Color.Transparent
-        Me.PaletteSlot44.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PaletteSlot44.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PaletteSlot44.Location = New System.Drawing.Point(269, 371)
-        Me.PaletteSlot44.Margin = New System.Windows.Forms.Padding(0)
-        Me.PaletteSlot44.Name = "CL44"
-        Me.PaletteSlot44.Size = New System.Drawing.Size(9, 9)
-        Me.PaletteSlot44.TabIndex = 627
-        Me.PaletteSlot44.Tag = "0"
+        Me.CL44.BackColor = System.Drawing.Color.Transparent
+        Me.CL44.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.CL44.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CL44.Location = New System.Drawing.Point(269, 371)
+        Me.CL44.Margin = New System.Windows.Forms.Padding(0)
+        Me.CL44.Name = "CL44"
+        Me.CL44.Size = New System.Drawing.Size(9, 9)
+        Me.CL44.TabIndex = 627
+        Me.CL44.Tag = "0"
         '
-        'PaletteSlot55
+        'CL55
         '
-        Me.PaletteSlot55.BackColor = System.Drawing.Color.Transparent
-        Me.PaletteSlot55.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PaletteSlot55.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PaletteSlot55.Location = New System.Drawing.Point(293, 379)
-        Me.PaletteSlot55.Margin = New System.Windows.Forms.Padding(0)
-        Me.PaletteSlot55.Name = "CL55"
-        Me.PaletteSlot55.Size = New System.Drawing.Size(9, 9)
-        Me.PaletteSlot55.TabIndex = 637
-        Me.PaletteSlot55.Tag = "0"
+        Me.CL55.BackColor = System.Drawing.Color.Transparent
+        Me.CL55.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.CL55.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CL55.Location = New System.Drawing.Point(293, 379)
+        Me.CL55.Margin = New System.Windows.Forms.Padding(0)
+        Me.CL55.Name = "CL55"
+        Me.CL55.Size = New System.Drawing.Size(9, 9)
+        Me.CL55.TabIndex = 637
+        Me.CL55.Tag = "0"
         '
-        'PaletteSlot29
+        'CL29
         '
-        Me.PaletteSlot29.BackColor = System.Drawing.Color.Transparent
-        Me.PaletteSlot29.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PaletteSlot29.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PaletteSlot29.Location = New System.Drawing.Point(277, 355)
-        Me.PaletteSlot29.Margin = New System.Windows.Forms.Padding(0)
-        Me.PaletteSlot29.Name = "CL29"
-        Me.PaletteSlot29.Size = New System.Drawing.Size(9, 9)
-        Me.PaletteSlot29.TabIndex = 614
-        Me.PaletteSlot29.Tag = "0"
+        Me.CL29.BackColor = System.Drawing.Color.Transparent
+        Me.CL29.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.CL29.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CL29.Location = New System.Drawing.Point(277, 355)
+        Me.CL29.Margin = New System.Windows.Forms.Padding(0)
+        Me.CL29.Name = "CL29"
+        Me.CL29.Size = New System.Drawing.Size(9, 9)
+        Me.CL29.TabIndex = 614
+        Me.CL29.Tag = "0"
         '
-        'PaletteSlot19
+        'CL19
         '
-        Me.PaletteSlot19.BackColor = System.Drawing.Color.Transparent
-        Me.PaletteSlot19.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PaletteSlot19.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PaletteSlot19.Location = New System.Drawing.Point(261, 347)
-        Me.PaletteSlot19.Margin = New System.Windows.Forms.Padding(0)
-        Me.PaletteSlot19.Name = "CL19"
-        Me.PaletteSlot19.Size = New System.Drawing.Size(9, 9)
-        Me.PaletteSlot19.TabIndex = 605
-        Me.PaletteSlot19.Tag = "0"
+        Me.CL19.BackColor = System.Drawing.Color.Transparent
+        Me.CL19.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.CL19.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CL19.Location = New System.Drawing.Point(261, 347)
+        Me.CL19.Margin = New System.Windows.Forms.Padding(0)
+        Me.CL19.Name = "CL19"
+        Me.CL19.Size = New System.Drawing.Size(9, 9)
+        Me.CL19.TabIndex = 605
+        Me.CL19.Tag = "0"
         '
-        'PaletteSlot45
+        'CL45
         '
-        Me.PaletteSlot45.BackColor = System.Drawing.Color.Transparent
-        Me.PaletteSlot45.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PaletteSlot45.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PaletteSlot45.Location = New System.Drawing.Point(277, 371)
-        Me.PaletteSlot45.Margin = New System.Windows.Forms.Padding(0)
-        Me.PaletteSlot45.Name = "CL45"
-        Me.PaletteSlot45.Size = New System.Drawing.Size(9, 9)
-        Me.PaletteSlot45.TabIndex = 628
-        Me.PaletteSlot45.Tag = "0"
+        Me.CL45.BackColor = System.Drawing.Color.Transparent
+        Me.CL45.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.CL45.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CL45.Location = New System.Drawing.Point(277, 371)
+        Me.CL45.Margin = New System.Windows.Forms.Padding(0)
+        Me.CL45.Name = "CL45"
+        Me.CL45.Size = New System.Drawing.Size(9, 9)
+        Me.CL45.TabIndex = 628
+        Me.CL45.Tag = "0"
         '
-        'PaletteSlot54
+        'CL54
         '
-        Me.PaletteSlot54.BackColor = System.Drawing.Color.Transparent
-        Me.PaletteSlot54.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PaletteSlot54.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PaletteSlot54.Location = New System.Drawing.Point(285, 379)
-        Me.PaletteSlot54.Margin = New System.Windows.Forms.Padding(0)
-        Me.PaletteSlot54.Name = "CL54"
-        Me.PaletteSlot54.Size = New System.Drawing.Size(9, 9)
-        Me.PaletteSlot54.TabIndex = 636
-        Me.PaletteSlot54.Tag = "0"
+        Me.CL54.BackColor = System.Drawing.Color.Transparent
+        Me.CL54.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.CL54.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CL54.Location = New System.Drawing.Point(285, 379)
+        Me.CL54.Margin = New System.Windows.Forms.Padding(0)
+        Me.CL54.Name = "CL54"
+        Me.CL54.Size = New System.Drawing.Size(9, 9)
+        Me.CL54.TabIndex = 636
+        Me.CL54.Tag = "0"
         '
-        'PaletteSlot28
+        'CL28
         '
-        Me.PaletteSlot28.BackColor = System.Drawing.Color.Transparent
-        Me.PaletteSlot28.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PaletteSlot28.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PaletteSlot28.Location = New System.Drawing.Point(269, 355)
-        Me.PaletteSlot28.Margin = New System.Windows.Forms.Padding(0)
-        Me.PaletteSlot28.Name = "CL28"
-        Me.PaletteSlot28.Size = New System.Drawing.Size(9, 9)
-        Me.PaletteSlot28.TabIndex = 613
-        Me.PaletteSlot28.Tag = "0"
+        Me.CL28.BackColor = System.Drawing.Color.Transparent
+        Me.CL28.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.CL28.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CL28.Location = New System.Drawing.Point(269, 355)
+        Me.CL28.Margin = New System.Windows.Forms.Padding(0)
+        Me.CL28.Name = "CL28"
+        Me.CL28.Size = New System.Drawing.Size(9, 9)
+        Me.CL28.TabIndex = 613
+        Me.CL28.Tag = "0"
         '
-        'PaletteSlot20
+        'CL20
         '
-        Me.PaletteSlot20.BackColor = System.Drawing.Color.Transparent
-        Me.PaletteSlot20.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PaletteSlot20.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PaletteSlot20.Location = New System.Drawing.Point(269, 347)
-        Me.PaletteSlot20.Margin = New System.Windows.Forms.Padding(0)
-        Me.PaletteSlot20.Name = "CL20"
-        Me.PaletteSlot20.Size = New System.Drawing.Size(9, 9)
-        Me.PaletteSlot20.TabIndex = 606
-        Me.PaletteSlot20.Tag = "0"
+        Me.CL20.BackColor = System.Drawing.Color.Transparent
+        Me.CL20.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.CL20.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CL20.Location = New System.Drawing.Point(269, 347)
+        Me.CL20.Margin = New System.Windows.Forms.Padding(0)
+        Me.CL20.Name = "CL20"
+        Me.CL20.Size = New System.Drawing.Size(9, 9)
+        Me.CL20.TabIndex = 606
+        Me.CL20.Tag = "0"
         '
-        'PaletteSlot46
+        'CL46
         '
-        Me.PaletteSlot46.BackColor = System.Drawing.Color.Transparent
-        Me.PaletteSlot46.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PaletteSlot46.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PaletteSlot46.Location = New System.Drawing.Point(285, 371)
-        Me.PaletteSlot46.Margin = New System.Windows.Forms.Padding(0)
-        Me.PaletteSlot46.Name = "CL46"
-        Me.PaletteSlot46.Size = New System.Drawing.Size(9, 9)
-        Me.PaletteSlot46.TabIndex = 629
-        Me.PaletteSlot46.Tag = "0"
+        Me.CL46.BackColor = System.Drawing.Color.Transparent
+        Me.CL46.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.CL46.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CL46.Location = New System.Drawing.Point(285, 371)
+        Me.CL46.Margin = New System.Windows.Forms.Padding(0)
+        Me.CL46.Name = "CL46"
+        Me.CL46.Size = New System.Drawing.Size(9, 9)
+        Me.CL46.TabIndex = 629
+        Me.CL46.Tag = "0"
         '
-        'PaletteSlot53
+        'CL53
         '
-        Me.PaletteSlot53.BackColor = System.Drawing.Color.Transparent
-        Me.PaletteSlot53.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PaletteSlot53.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PaletteSlot53.Location = New System.Drawing.Point(277, 379)
-        Me.PaletteSlot53.Margin = New System.Windows.Forms.Padding(0)
-        Me.PaletteSlot53.Name = "CL53"
-        Me.PaletteSlot53.Size = New System.Drawing.Size(9, 9)
-        Me.PaletteSlot53.TabIndex = 635
-        Me.PaletteSlot53.Tag = "0"
+        Me.CL53.BackColor = System.Drawing.Color.Transparent
+        Me.CL53.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.CL53.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CL53.Location = New System.Drawing.Point(277, 379)
+        Me.CL53.Margin = New System.Windows.Forms.Padding(0)
+        Me.CL53.Name = "CL53"
+        Me.CL53.Size = New System.Drawing.Size(9, 9)
+        Me.CL53.TabIndex = 635
+        Me.CL53.Tag = "0"
         '
-        'PaletteSlot27
+        'CL27
         '
-        Me.PaletteSlot27.BackColor = System.Drawing.Color.Transparent
-        Me.PaletteSlot27.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PaletteSlot27.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PaletteSlot27.Location = New System.Drawing.Point(261, 355)
-        Me.PaletteSlot27.Margin = New System.Windows.Forms.Padding(0)
-        Me.PaletteSlot27.Name = "CL27"
-        Me.PaletteSlot27.Size = New System.Drawing.Size(9, 9)
-        Me.PaletteSlot27.TabIndex = 612
-        Me.PaletteSlot27.Tag = "0"
+        Me.CL27.BackColor = System.Drawing.Color.Transparent
+        Me.CL27.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.CL27.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CL27.Location = New System.Drawing.Point(261, 355)
+        Me.CL27.Margin = New System.Windows.Forms.Padding(0)
+        Me.CL27.Name = "CL27"
+        Me.CL27.Size = New System.Drawing.Size(9, 9)
+        Me.CL27.TabIndex = 612
+        Me.CL27.Tag = "0"
         '
-        'PaletteSlot21
+        'CL21
         '
-        Me.PaletteSlot21.BackColor = System.Drawing.Color.Transparent
-        Me.PaletteSlot21.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PaletteSlot21.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PaletteSlot21.Location = New System.Drawing.Point(277, 347)
-        Me.PaletteSlot21.Margin = New System.Windows.Forms.Padding(0)
-        Me.PaletteSlot21.Name = "CL21"
-        Me.PaletteSlot21.Size = New System.Drawing.Size(9, 9)
-        Me.PaletteSlot21.TabIndex = 607
-        Me.PaletteSlot21.Tag = "0"
+        Me.CL21.BackColor = System.Drawing.Color.Transparent
+        Me.CL21.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.CL21.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CL21.Location = New System.Drawing.Point(277, 347)
+        Me.CL21.Margin = New System.Windows.Forms.Padding(0)
+        Me.CL21.Name = "CL21"
+        Me.CL21.Size = New System.Drawing.Size(9, 9)
+        Me.CL21.TabIndex = 607
+        Me.CL21.Tag = "0"
         '
-        'PaletteSlot47
+        'CL47
         '
-        Me.PaletteSlot47.BackColor = System.Drawing.Color.Transparent
-        Me.PaletteSlot47.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PaletteSlot47.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PaletteSlot47.Location = New System.Drawing.Point(293, 371)
-        Me.PaletteSlot47.Margin = New System.Windows.Forms.Padding(0)
-        Me.PaletteSlot47.Name = "CL47"
-        Me.PaletteSlot47.Size = New System.Drawing.Size(9, 9)
-        Me.PaletteSlot47.TabIndex = 630
-        Me.PaletteSlot47.Tag = "0"
+        Me.CL47.BackColor = System.Drawing.Color.Transparent
+        Me.CL47.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.CL47.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CL47.Location = New System.Drawing.Point(293, 371)
+        Me.CL47.Margin = New System.Windows.Forms.Padding(0)
+        Me.CL47.Name = "CL47"
+        Me.CL47.Size = New System.Drawing.Size(9, 9)
+        Me.CL47.TabIndex = 630
+        Me.CL47.Tag = "0"
         '
-        'PaletteSlot52
+        'CL52
         '
-        Me.PaletteSlot52.BackColor = System.Drawing.Color.Transparent
-        Me.PaletteSlot52.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PaletteSlot52.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PaletteSlot52.Location = New System.Drawing.Point(269, 379)
-        Me.PaletteSlot52.Margin = New System.Windows.Forms.Padding(0)
-        Me.PaletteSlot52.Name = "CL52"
-        Me.PaletteSlot52.Size = New System.Drawing.Size(9, 9)
-        Me.PaletteSlot52.TabIndex = 634
-        Me.PaletteSlot52.Tag = "0"
+        Me.CL52.BackColor = System.Drawing.Color.Transparent
+        Me.CL52.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.CL52.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CL52.Location = New System.Drawing.Point(269, 379)
+        Me.CL52.Margin = New System.Windows.Forms.Padding(0)
+        Me.CL52.Name = "CL52"
+        Me.CL52.Size = New System.Drawing.Size(9, 9)
+        Me.CL52.TabIndex = 634
+        Me.CL52.Tag = "0"
         '
-        'PaletteSlot26
+        'CL26
         '
-        Me.PaletteSlot26.BackColor = System.Drawing.Color.Transparent
-        Me.PaletteSlot26.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PaletteSlot26.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PaletteSlot26.Location = New System.Drawing.Point(253, 355)
-        Me.PaletteSlot26.Margin = New System.Windows.Forms.Padding(0)
-        Me.PaletteSlot26.Name = "CL26"
-        Me.PaletteSlot26.Size = New System.Drawing.Size(9, 9)
-        Me.PaletteSlot26.TabIndex = 611
-        Me.PaletteSlot26.Tag = "0"
+        Me.CL26.BackColor = System.Drawing.Color.Transparent
+        Me.CL26.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.CL26.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CL26.Location = New System.Drawing.Point(253, 355)
+        Me.CL26.Margin = New System.Windows.Forms.Padding(0)
+        Me.CL26.Name = "CL26"
+        Me.CL26.Size = New System.Drawing.Size(9, 9)
+        Me.CL26.TabIndex = 611
+        Me.CL26.Tag = "0"
         '
-        'PaletteSlot22
+        'CL22
         '
-        Me.PaletteSlot22.BackColor = System.Drawing.Color.Transparent
-        Me.PaletteSlot22.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PaletteSlot22.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PaletteSlot22.Location = New System.Drawing.Point(285, 347)
-        Me.PaletteSlot22.Margin = New System.Windows.Forms.Padding(0)
-        Me.PaletteSlot22.Name = "CL22"
-        Me.PaletteSlot22.Size = New System.Drawing.Size(9, 9)
-        Me.PaletteSlot22.TabIndex = 608
-        Me.PaletteSlot22.Tag = "0"
+        Me.CL22.BackColor = System.Drawing.Color.Transparent
+        Me.CL22.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.CL22.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CL22.Location = New System.Drawing.Point(285, 347)
+        Me.CL22.Margin = New System.Windows.Forms.Padding(0)
+        Me.CL22.Name = "CL22"
+        Me.CL22.Size = New System.Drawing.Size(9, 9)
+        Me.CL22.TabIndex = 608
+        Me.CL22.Tag = "0"
         '
-        'PaletteSlot49
+        'CL49
         '
-        Me.PaletteSlot49.BackColor = System.Drawing.Color.Transparent
-        Me.PaletteSlot49.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PaletteSlot49.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PaletteSlot49.Location = New System.Drawing.Point(245, 379)
-        Me.PaletteSlot49.Margin = New System.Windows.Forms.Padding(0)
-        Me.PaletteSlot49.Name = "CL49"
-        Me.PaletteSlot49.Size = New System.Drawing.Size(9, 9)
-        Me.PaletteSlot49.TabIndex = 631
-        Me.PaletteSlot49.Tag = "0"
+        Me.CL49.BackColor = System.Drawing.Color.Transparent
+        Me.CL49.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.CL49.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CL49.Location = New System.Drawing.Point(245, 379)
+        Me.CL49.Margin = New System.Windows.Forms.Padding(0)
+        Me.CL49.Name = "CL49"
+        Me.CL49.Size = New System.Drawing.Size(9, 9)
+        Me.CL49.TabIndex = 631
+        Me.CL49.Tag = "0"
         '
-        'PaletteSlot51
+        'CL51
         '
-        Me.PaletteSlot51.BackColor = System.Drawing.Color.Transparent
-        Me.PaletteSlot51.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PaletteSlot51.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PaletteSlot51.Location = New System.Drawing.Point(261, 379)
-        Me.PaletteSlot51.Margin = New System.Windows.Forms.Padding(0)
-        Me.PaletteSlot51.Name = "CL51"
-        Me.PaletteSlot51.Size = New System.Drawing.Size(9, 9)
-        Me.PaletteSlot51.TabIndex = 633
-        Me.PaletteSlot51.Tag = "0"
+        Me.CL51.BackColor = System.Drawing.Color.Transparent
+        Me.CL51.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.CL51.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CL51.Location = New System.Drawing.Point(261, 379)
+        Me.CL51.Margin = New System.Windows.Forms.Padding(0)
+        Me.CL51.Name = "CL51"
+        Me.CL51.Size = New System.Drawing.Size(9, 9)
+        Me.CL51.TabIndex = 633
+        Me.CL51.Tag = "0"
         '
-        'PaletteSlot25
+        'CL25
         '
-        Me.PaletteSlot25.BackColor = System.Drawing.Color.Transparent
-        Me.PaletteSlot25.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PaletteSlot25.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PaletteSlot25.Location = New System.Drawing.Point(245, 355)
-        Me.PaletteSlot25.Margin = New System.Windows.Forms.Padding(0)
-        Me.PaletteSlot25.Name = "CL25"
-        Me.PaletteSlot25.Size = New System.Drawing.Size(9, 9)
-        Me.PaletteSlot25.TabIndex = 610
-        Me.PaletteSlot25.Tag = "0"
+        Me.CL25.BackColor = System.Drawing.Color.Transparent
+        Me.CL25.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.CL25.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CL25.Location = New System.Drawing.Point(245, 355)
+        Me.CL25.Margin = New System.Windows.Forms.Padding(0)
+        Me.CL25.Name = "CL25"
+        Me.CL25.Size = New System.Drawing.Size(9, 9)
+        Me.CL25.TabIndex = 610
+        Me.CL25.Tag = "0"
         '
-        'PaletteSlot23
+        'CL23
         '
-        Me.PaletteSlot23.BackColor = System.Drawing.Color.Transparent
-        Me.PaletteSlot23.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PaletteSlot23.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PaletteSlot23.Location = New System.Drawing.Point(293, 347)
-        Me.PaletteSlot23.Margin = New System.Windows.Forms.Padding(0)
-        Me.PaletteSlot23.Name = "CL23"
-        Me.PaletteSlot23.Size = New System.Drawing.Size(9, 9)
-        Me.PaletteSlot23.TabIndex = 609
-        Me.PaletteSlot23.Tag = "0"
+        Me.CL23.BackColor = System.Drawing.Color.Transparent
+        Me.CL23.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.CL23.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CL23.Location = New System.Drawing.Point(293, 347)
+        Me.CL23.Margin = New System.Windows.Forms.Padding(0)
+        Me.CL23.Name = "CL23"
+        Me.CL23.Size = New System.Drawing.Size(9, 9)
+        Me.CL23.TabIndex = 609
+        Me.CL23.Tag = "0"
         '
-        'PaletteSlot50
+        'CL50
         '
-        Me.PaletteSlot50.BackColor = System.Drawing.Color.Transparent
-        Me.PaletteSlot50.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.PaletteSlot50.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PaletteSlot50.Location = New System.Drawing.Point(253, 379)
-        Me.PaletteSlot50.Margin = New System.Windows.Forms.Padding(0)
-        Me.PaletteSlot50.Name = "CL50"
-        Me.PaletteSlot50.Size = New System.Drawing.Size(9, 9)
-        Me.PaletteSlot50.TabIndex = 632
-        Me.PaletteSlot50.Tag = "0"
+        Me.CL50.BackColor = System.Drawing.Color.Transparent
+        Me.CL50.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.CL50.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CL50.Location = New System.Drawing.Point(253, 379)
+        Me.CL50.Margin = New System.Windows.Forms.Padding(0)
+        Me.CL50.Name = "CL50"
+        Me.CL50.Size = New System.Drawing.Size(9, 9)
+        Me.CL50.TabIndex = 632
+        Me.CL50.Tag = "0"
         '
         'MasterGuild
         '
@@ -2453,20 +2453,20 @@ Partial Class GuildMaker
         Me.Controls.Add(Me.GuildSearch)
         Me.Controls.Add(Me.MK8)
         Me.Controls.Add(Me.GuildsL)
-        Me.Controls.Add(Me.GuildLabel63)
+        Me.Controls.Add(Me.MK63)
         Me.Controls.Add(Me.Chart)
-        Me.Controls.Add(Me.GuildLabel62)
-        Me.Controls.Add(Me.GuildLabel61)
-        Me.Controls.Add(Me.GuildLabel60)
-        Me.Controls.Add(Me.GuildLabel59)
-        Me.Controls.Add(Me.GuildLabel58)
-        Me.Controls.Add(Me.GuildLabel57)
-        Me.Controls.Add(Me.GuildLabel55)
-        Me.Controls.Add(Me.GuildLabel54)
-        Me.Controls.Add(Me.GuildLabel53)
-        Me.Controls.Add(Me.GuildLabel52)
-        Me.Controls.Add(Me.GuildLabel51)
-        Me.Controls.Add(Me.GuildLabel50)
+        Me.Controls.Add(Me.MK62)
+        Me.Controls.Add(Me.MK61)
+        Me.Controls.Add(Me.MK60)
+        Me.Controls.Add(Me.MK59)
+        Me.Controls.Add(Me.MK58)
+        Me.Controls.Add(Me.MK57)
+        Me.Controls.Add(Me.MK55)
+        Me.Controls.Add(Me.MK54)
+        Me.Controls.Add(Me.MK53)
+        Me.Controls.Add(Me.MK52)
+        Me.Controls.Add(Me.MK51)
+        Me.Controls.Add(Me.MK50)
         Me.Controls.Add(Me.Label69)
         Me.Controls.Add(Me.Label70)
         Me.Controls.Add(Me.NameGuild)
@@ -2484,22 +2484,22 @@ Partial Class GuildMaker
         Me.Controls.Add(Me.CL61)
         Me.Controls.Add(Me.CL60)
         Me.Controls.Add(Me.CL59)
-        Me.Controls.Add(Me.PaletteSlot58)
-        Me.Controls.Add(Me.PaletteSlot57)
-        Me.Controls.Add(Me.PaletteSlot55)
-        Me.Controls.Add(Me.PaletteSlot54)
-        Me.Controls.Add(Me.PaletteSlot53)
-        Me.Controls.Add(Me.PaletteSlot47)
-        Me.Controls.Add(Me.PaletteSlot52)
-        Me.Controls.Add(Me.PaletteSlot51)
-        Me.Controls.Add(Me.PaletteSlot50)
+        Me.Controls.Add(Me.CL58)
+        Me.Controls.Add(Me.CL57)
+        Me.Controls.Add(Me.CL55)
+        Me.Controls.Add(Me.CL54)
+        Me.Controls.Add(Me.CL53)
+        Me.Controls.Add(Me.CL47)
+        Me.Controls.Add(Me.CL52)
+        Me.Controls.Add(Me.CL51)
+        Me.Controls.Add(Me.CL50)
         Me.Controls.Add(Me.ColorSlot16)
-        Me.Controls.Add(Me.PaletteSlot49)
-        Me.Controls.Add(Me.PaletteSlot46)
-        Me.Controls.Add(Me.PaletteSlot45)
-        Me.Controls.Add(Me.PaletteSlot44)
-        Me.Controls.Add(Me.PaletteSlot43)
-        Me.Controls.Add(Me.PaletteSlot42)
+        Me.Controls.Add(Me.CL49)
+        Me.Controls.Add(Me.CL46)
+        Me.Controls.Add(Me.CL45)
+        Me.Controls.Add(Me.CL44)
+        Me.Controls.Add(Me.CL43)
+        Me.Controls.Add(Me.CL42)
         Me.Controls.Add(Me.CL41)
         Me.Controls.Add(Me.CL39)
         Me.Controls.Add(Me.CL38)
@@ -2508,21 +2508,21 @@ Partial Class GuildMaker
         Me.Controls.Add(Me.CL35)
         Me.Controls.Add(Me.CL34)
         Me.Controls.Add(Me.CL33)
-        Me.Controls.Add(Me.PaletteSlot31)
-        Me.Controls.Add(Me.PaletteSlot30)
-        Me.Controls.Add(Me.PaletteSlot29)
-        Me.Controls.Add(Me.PaletteSlot28)
-        Me.Controls.Add(Me.PaletteSlot27)
-        Me.Controls.Add(Me.PaletteSlot26)
-        Me.Controls.Add(Me.PaletteSlot25)
-        Me.Controls.Add(Me.PaletteSlot23)
-        Me.Controls.Add(Me.PaletteSlot22)
-        Me.Controls.Add(Me.PaletteSlot21)
-        Me.Controls.Add(Me.PaletteSlot20)
-        Me.Controls.Add(Me.PaletteSlot19)
-        Me.Controls.Add(Me.PaletteSlot18)
-        Me.Controls.Add(Me.PaletteSlot17)
-        Me.Controls.Add(Me.PaletteSlot15)
+        Me.Controls.Add(Me.CL31)
+        Me.Controls.Add(Me.CL30)
+        Me.Controls.Add(Me.CL29)
+        Me.Controls.Add(Me.CL28)
+        Me.Controls.Add(Me.CL27)
+        Me.Controls.Add(Me.CL26)
+        Me.Controls.Add(Me.CL25)
+        Me.Controls.Add(Me.CL23)
+        Me.Controls.Add(Me.CL22)
+        Me.Controls.Add(Me.CL21)
+        Me.Controls.Add(Me.CL20)
+        Me.Controls.Add(Me.CL19)
+        Me.Controls.Add(Me.CL18)
+        Me.Controls.Add(Me.CL17)
+        Me.Controls.Add(Me.CL15)
         Me.Controls.Add(Me.CL14)
         Me.Controls.Add(Me.CL13)
         Me.Controls.Add(Me.CL12)
@@ -2536,45 +2536,45 @@ Partial Class GuildMaker
         Me.Controls.Add(Me.CL3)
         Me.Controls.Add(Me.CL2)
         Me.Controls.Add(Me.CL1)
-        Me.Controls.Add(Me.GuildLabel49)
-        Me.Controls.Add(Me.GuildLabel47)
-        Me.Controls.Add(Me.GuildLabel46)
-        Me.Controls.Add(Me.GuildLabel45)
-        Me.Controls.Add(Me.GuildLabel44)
-        Me.Controls.Add(Me.GuildLabel43)
-        Me.Controls.Add(Me.GuildLabel42)
-        Me.Controls.Add(Me.GuildLabel41)
-        Me.Controls.Add(Me.GuildLabel39)
-        Me.Controls.Add(Me.GuildLabel38)
-        Me.Controls.Add(Me.GuildLabel37)
-        Me.Controls.Add(Me.GuildLabel36)
-        Me.Controls.Add(Me.GuildLabel35)
-        Me.Controls.Add(Me.GuildLabel34)
-        Me.Controls.Add(Me.GuildLabel33)
-        Me.Controls.Add(Me.GuildLabel31)
-        Me.Controls.Add(Me.GuildLabel30)
-        Me.Controls.Add(Me.GuildLabel29)
-        Me.Controls.Add(Me.GuildLabel28)
-        Me.Controls.Add(Me.GuildLabel27)
-        Me.Controls.Add(Me.GuildLabel26)
-        Me.Controls.Add(Me.GuildLabel25)
-        Me.Controls.Add(Me.GuildLabel23)
-        Me.Controls.Add(Me.GuildLabel22)
-        Me.Controls.Add(Me.GuildLabel21)
-        Me.Controls.Add(Me.GuildLabel20)
-        Me.Controls.Add(Me.GuildLabel19)
-        Me.Controls.Add(Me.GuildLabel18)
-        Me.Controls.Add(Me.GuildLabel17)
-        Me.Controls.Add(Me.GuildLabel15)
-        Me.Controls.Add(Me.GuildLabel14)
-        Me.Controls.Add(Me.GuildLabel13)
-        Me.Controls.Add(Me.GuildLabel12)
-        Me.Controls.Add(Me.GuildLabel11)
-        Me.Controls.Add(Me.GuildLabel10)
-        Me.Controls.Add(Me.GuildLabel9)
-        Me.Controls.Add(Me.GuildLabel7)
-        Me.Controls.Add(Me.GuildLabel6)
-        Me.Controls.Add(Me.GuildLabel5)
+        Me.Controls.Add(Me.MK49)
+        Me.Controls.Add(Me.MK47)
+        Me.Controls.Add(Me.MK46)
+        Me.Controls.Add(Me.MK45)
+        Me.Controls.Add(Me.MK44)
+        Me.Controls.Add(Me.MK43)
+        Me.Controls.Add(Me.MK42)
+        Me.Controls.Add(Me.MK41)
+        Me.Controls.Add(Me.MK39)
+        Me.Controls.Add(Me.MK38)
+        Me.Controls.Add(Me.MK37)
+        Me.Controls.Add(Me.MK36)
+        Me.Controls.Add(Me.MK35)
+        Me.Controls.Add(Me.MK34)
+        Me.Controls.Add(Me.MK33)
+        Me.Controls.Add(Me.MK31)
+        Me.Controls.Add(Me.MK30)
+        Me.Controls.Add(Me.MK29)
+        Me.Controls.Add(Me.MK28)
+        Me.Controls.Add(Me.MK27)
+        Me.Controls.Add(Me.MK26)
+        Me.Controls.Add(Me.MK25)
+        Me.Controls.Add(Me.MK23)
+        Me.Controls.Add(Me.MK22)
+        Me.Controls.Add(Me.MK21)
+        Me.Controls.Add(Me.MK20)
+        Me.Controls.Add(Me.MK19)
+        Me.Controls.Add(Me.MK18)
+        Me.Controls.Add(Me.MK17)
+        Me.Controls.Add(Me.MK15)
+        Me.Controls.Add(Me.MK14)
+        Me.Controls.Add(Me.MK13)
+        Me.Controls.Add(Me.MK12)
+        Me.Controls.Add(Me.MK11)
+        Me.Controls.Add(Me.MK10)
+        Me.Controls.Add(Me.MK9)
+        Me.Controls.Add(Me.MK7)
+        Me.Controls.Add(Me.MK6)
+        Me.Controls.Add(Me.MK5)
         Me.Controls.Add(Me.MK4)
         Me.Controls.Add(Me.MK3)
         Me.Controls.Add(Me.MK2)

@@ -18,83 +18,79 @@ Partial Public Class GuildMaker
         Me.CL14.Tag = Me.CurrentColor.Tag
     End Sub
 
-    ''' <summary>
-    ''' The Handles clause, not the method name, decides which control this runs for. Here that is
-    ''' PaletteSlot15, and renaming the control means updating this clause.
-    ''' </summary>
-    Private Sub CL15_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PaletteSlot15.Click
-        Me.PaletteSlot15.BackColor = Me.CurrentColor.BackColor
-        Me.PaletteSlot15.Tag = Me.CurrentColor.Tag
+    Private Sub CL15_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CL15.Click
+        Me.CL15.BackColor = Me.CurrentColor.BackColor
+        Me.CL15.Tag = Me.CurrentColor.Tag
     End Sub
 
-    Private Sub CL17_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PaletteSlot17.Click
-        Me.PaletteSlot17.BackColor = Me.CurrentColor.BackColor
-        Me.PaletteSlot17.Tag = Me.CurrentColor.Tag
+    Private Sub CL17_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CL17.Click
+        Me.CL17.BackColor = Me.CurrentColor.BackColor
+        Me.CL17.Tag = Me.CurrentColor.Tag
     End Sub
 
-    Private Sub CL18_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PaletteSlot18.Click
-        Me.PaletteSlot18.BackColor = Me.CurrentColor.BackColor
-        Me.PaletteSlot18.Tag = Me.CurrentColor.Tag
+    Private Sub CL18_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CL18.Click
+        Me.CL18.BackColor = Me.CurrentColor.BackColor
+        Me.CL18.Tag = Me.CurrentColor.Tag
     End Sub
 
-    Private Sub CL19_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PaletteSlot19.Click
-        Me.PaletteSlot19.BackColor = Me.CurrentColor.BackColor
-        Me.PaletteSlot19.Tag = Me.CurrentColor.Tag
+    Private Sub CL19_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CL19.Click
+        Me.CL19.BackColor = Me.CurrentColor.BackColor
+        Me.CL19.Tag = Me.CurrentColor.Tag
     End Sub
 
-    Private Sub CL20_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PaletteSlot20.Click
-        Me.PaletteSlot20.BackColor = Me.CurrentColor.BackColor
-        Me.PaletteSlot20.Tag = Me.CurrentColor.Tag
+    Private Sub CL20_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CL20.Click
+        Me.CL20.BackColor = Me.CurrentColor.BackColor
+        Me.CL20.Tag = Me.CurrentColor.Tag
     End Sub
 
-    Private Sub CL21_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PaletteSlot21.Click
-        Me.PaletteSlot21.BackColor = Me.CurrentColor.BackColor
-        Me.PaletteSlot21.Tag = Me.CurrentColor.Tag
+    Private Sub CL21_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CL21.Click
+        Me.CL21.BackColor = Me.CurrentColor.BackColor
+        Me.CL21.Tag = Me.CurrentColor.Tag
     End Sub
 
-    Private Sub CL22_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PaletteSlot22.Click
-        Me.PaletteSlot22.BackColor = Me.CurrentColor.BackColor
-        Me.PaletteSlot22.Tag = Me.CurrentColor.Tag
+    Private Sub CL22_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CL22.Click
+        Me.CL22.BackColor = Me.CurrentColor.BackColor
+        Me.CL22.Tag = Me.CurrentColor.Tag
     End Sub
 
-    Private Sub CL23_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PaletteSlot23.Click
-        Me.PaletteSlot23.BackColor = Me.CurrentColor.BackColor
-        Me.PaletteSlot23.Tag = Me.CurrentColor.Tag
+    Private Sub CL23_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CL23.Click
+        Me.CL23.BackColor = Me.CurrentColor.BackColor
+        Me.CL23.Tag = Me.CurrentColor.Tag
     End Sub
 
-    Private Sub CL25_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PaletteSlot25.Click
-        Me.PaletteSlot25.BackColor = Me.CurrentColor.BackColor
-        Me.PaletteSlot25.Tag = Me.CurrentColor.Tag
+    Private Sub CL25_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CL25.Click
+        Me.CL25.BackColor = Me.CurrentColor.BackColor
+        Me.CL25.Tag = Me.CurrentColor.Tag
     End Sub
 
-    Private Sub CL26_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PaletteSlot26.Click
-        Me.PaletteSlot26.BackColor = Me.CurrentColor.BackColor
-        Me.PaletteSlot26.Tag = Me.CurrentColor.Tag
+    Private Sub CL26_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CL26.Click
+        Me.CL26.BackColor = Me.CurrentColor.BackColor
+        Me.CL26.Tag = Me.CurrentColor.Tag
     End Sub
 
-    Private Sub CL27_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PaletteSlot27.Click
-        Me.PaletteSlot27.BackColor = Me.CurrentColor.BackColor
-        Me.PaletteSlot27.Tag = Me.CurrentColor.Tag
+    Private Sub CL27_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CL27.Click
+        Me.CL27.BackColor = Me.CurrentColor.BackColor
+        Me.CL27.Tag = Me.CurrentColor.Tag
     End Sub
 
-    Private Sub CL28_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PaletteSlot28.Click
-        Me.PaletteSlot28.BackColor = Me.CurrentColor.BackColor
-        Me.PaletteSlot28.Tag = Me.CurrentColor.Tag
+    Private Sub CL28_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CL28.Click
+        Me.CL28.BackColor = Me.CurrentColor.BackColor
+        Me.CL28.Tag = Me.CurrentColor.Tag
     End Sub
 
-    Private Sub CL29_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PaletteSlot29.Click
-        Me.PaletteSlot29.BackColor = Me.CurrentColor.BackColor
-        Me.PaletteSlot29.Tag = Me.CurrentColor.Tag
+    Private Sub CL29_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CL29.Click
+        Me.CL29.BackColor = Me.CurrentColor.BackColor
+        Me.CL29.Tag = Me.CurrentColor.Tag
     End Sub
 
-    Private Sub CL30_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PaletteSlot30.Click
-        Me.PaletteSlot30.BackColor = Me.CurrentColor.BackColor
-        Me.PaletteSlot30.Tag = Me.CurrentColor.Tag
+    Private Sub CL30_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CL30.Click
+        Me.CL30.BackColor = Me.CurrentColor.BackColor
+        Me.CL30.Tag = Me.CurrentColor.Tag
     End Sub
 
-    Private Sub CL31_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PaletteSlot31.Click
-        Me.PaletteSlot31.BackColor = Me.CurrentColor.BackColor
-        Me.PaletteSlot31.Tag = Me.CurrentColor.Tag
+    Private Sub CL31_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CL31.Click
+        Me.CL31.BackColor = Me.CurrentColor.BackColor
+        Me.CL31.Tag = Me.CurrentColor.Tag
     End Sub
 
     ''' <summary>
@@ -141,79 +137,79 @@ Partial Public Class GuildMaker
         Me.CL41.Tag = Me.CurrentColor.Tag
     End Sub
 
-    Private Sub CL42_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PaletteSlot42.Click
-        Me.PaletteSlot42.BackColor = Me.CurrentColor.BackColor
-        Me.PaletteSlot42.Tag = Me.CurrentColor.Tag
+    Private Sub CL42_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CL42.Click
+        Me.CL42.BackColor = Me.CurrentColor.BackColor
+        Me.CL42.Tag = Me.CurrentColor.Tag
     End Sub
 
-    Private Sub CL43_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PaletteSlot43.Click
-        Me.PaletteSlot43.BackColor = Me.CurrentColor.BackColor
-        Me.PaletteSlot43.Tag = Me.CurrentColor.Tag
+    Private Sub CL43_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CL43.Click
+        Me.CL43.BackColor = Me.CurrentColor.BackColor
+        Me.CL43.Tag = Me.CurrentColor.Tag
     End Sub
 
-    Private Sub CL44_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PaletteSlot44.Click
-        Me.PaletteSlot44.BackColor = Me.CurrentColor.BackColor
-        Me.PaletteSlot44.Tag = Me.CurrentColor.Tag
+    Private Sub CL44_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CL44.Click
+        Me.CL44.BackColor = Me.CurrentColor.BackColor
+        Me.CL44.Tag = Me.CurrentColor.Tag
     End Sub
 
-    Private Sub CL45_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PaletteSlot45.Click
-        Me.PaletteSlot45.BackColor = Me.CurrentColor.BackColor
-        Me.PaletteSlot45.Tag = Me.CurrentColor.Tag
+    Private Sub CL45_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CL45.Click
+        Me.CL45.BackColor = Me.CurrentColor.BackColor
+        Me.CL45.Tag = Me.CurrentColor.Tag
     End Sub
 
-    Private Sub CL46_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PaletteSlot46.Click
-        Me.PaletteSlot46.BackColor = Me.CurrentColor.BackColor
-        Me.PaletteSlot46.Tag = Me.CurrentColor.Tag
+    Private Sub CL46_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CL46.Click
+        Me.CL46.BackColor = Me.CurrentColor.BackColor
+        Me.CL46.Tag = Me.CurrentColor.Tag
     End Sub
 
-    Private Sub CL49_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PaletteSlot49.Click
-        Me.PaletteSlot49.BackColor = Me.CurrentColor.BackColor
-        Me.PaletteSlot49.Tag = Me.CurrentColor.Tag
+    Private Sub CL49_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CL49.Click
+        Me.CL49.BackColor = Me.CurrentColor.BackColor
+        Me.CL49.Tag = Me.CurrentColor.Tag
     End Sub
 
-    Private Sub CL50_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PaletteSlot50.Click
-        Me.PaletteSlot50.BackColor = Me.CurrentColor.BackColor
-        Me.PaletteSlot50.Tag = Me.CurrentColor.Tag
+    Private Sub CL50_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CL50.Click
+        Me.CL50.BackColor = Me.CurrentColor.BackColor
+        Me.CL50.Tag = Me.CurrentColor.Tag
     End Sub
 
-    Private Sub CL51_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PaletteSlot51.Click
-        Me.PaletteSlot51.BackColor = Me.CurrentColor.BackColor
-        Me.PaletteSlot51.Tag = Me.CurrentColor.Tag
+    Private Sub CL51_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CL51.Click
+        Me.CL51.BackColor = Me.CurrentColor.BackColor
+        Me.CL51.Tag = Me.CurrentColor.Tag
     End Sub
 
-    Private Sub CL52_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PaletteSlot52.Click
-        Me.PaletteSlot52.BackColor = Me.CurrentColor.BackColor
-        Me.PaletteSlot52.Tag = Me.CurrentColor.Tag
+    Private Sub CL52_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CL52.Click
+        Me.CL52.BackColor = Me.CurrentColor.BackColor
+        Me.CL52.Tag = Me.CurrentColor.Tag
     End Sub
 
-    Private Sub CL47_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PaletteSlot47.Click
-        Me.PaletteSlot47.BackColor = Me.CurrentColor.BackColor
-        Me.PaletteSlot47.Tag = Me.CurrentColor.Tag
+    Private Sub CL47_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CL47.Click
+        Me.CL47.BackColor = Me.CurrentColor.BackColor
+        Me.CL47.Tag = Me.CurrentColor.Tag
     End Sub
 
-    Private Sub CL53_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PaletteSlot53.Click
-        Me.PaletteSlot53.BackColor = Me.CurrentColor.BackColor
-        Me.PaletteSlot53.Tag = Me.CurrentColor.Tag
+    Private Sub CL53_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CL53.Click
+        Me.CL53.BackColor = Me.CurrentColor.BackColor
+        Me.CL53.Tag = Me.CurrentColor.Tag
     End Sub
 
-    Private Sub CL54_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PaletteSlot54.Click
-        Me.PaletteSlot54.BackColor = Me.CurrentColor.BackColor
-        Me.PaletteSlot54.Tag = Me.CurrentColor.Tag
+    Private Sub CL54_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CL54.Click
+        Me.CL54.BackColor = Me.CurrentColor.BackColor
+        Me.CL54.Tag = Me.CurrentColor.Tag
     End Sub
 
-    Private Sub CL55_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PaletteSlot55.Click
-        Me.PaletteSlot55.BackColor = Me.CurrentColor.BackColor
-        Me.PaletteSlot55.Tag = Me.CurrentColor.Tag
+    Private Sub CL55_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CL55.Click
+        Me.CL55.BackColor = Me.CurrentColor.BackColor
+        Me.CL55.Tag = Me.CurrentColor.Tag
     End Sub
 
-    Private Sub CL57_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PaletteSlot57.Click
-        Me.PaletteSlot57.BackColor = Me.CurrentColor.BackColor
-        Me.PaletteSlot57.Tag = Me.CurrentColor.Tag
+    Private Sub CL57_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CL57.Click
+        Me.CL57.BackColor = Me.CurrentColor.BackColor
+        Me.CL57.Tag = Me.CurrentColor.Tag
     End Sub
 
-    Private Sub CL58_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PaletteSlot58.Click
-        Me.PaletteSlot58.BackColor = Me.CurrentColor.BackColor
-        Me.PaletteSlot58.Tag = Me.CurrentColor.Tag
+    Private Sub CL58_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CL58.Click
+        Me.CL58.BackColor = Me.CurrentColor.BackColor
+        Me.CL58.Tag = Me.CurrentColor.Tag
     End Sub
 
     Private Sub CL59_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CL59.Click

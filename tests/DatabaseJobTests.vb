@@ -48,7 +48,7 @@ Public Class DatabaseJobTests
         Assert.Equal("Arkon", Window.GuildMaster.Text)
         Assert.Equal(Color.Red, Window.MK1.BackColor)
         Assert.Equal(Color.Red, Window.MK16.BackColor)
-        Assert.Equal(Color.Transparent, Window.GuildLabel17.BackColor)
+        Assert.Equal(Color.Transparent, Window.MK17.BackColor)
         Assert.Equal("Caza a las nueve", Window.Noticia.Text)
         Assert.Equal("120", Window.Puntos.Text)
         Assert.Equal("Halcon", Window.GuildsFriend.SelectedItem)
