@@ -5,8 +5,8 @@ Partial Public Class GuildMaker
     Inherits Form
 
     ''' <summary>
-    ''' Keeps the window from staying maximized and rewrites one message's result so the window can
-    ''' be dragged.
+    ''' Keeps the window from staying maximized and answers the hit test of the client area as the
+    ''' caption's, so the window can be dragged by its background.
     ''' </summary>
     Protected Overrides Sub WndProc(ByRef m As Message)
 
@@ -15,13 +15,13 @@ Partial Public Class GuildMaker
         If WindowState = FormWindowState.Maximized Then WindowState = FormWindowState.Normal
 
         ' The base handler runs first so that its result can be inspected and replaced.
-        If m.Msg = MaxEntries Then
+        If m.Msg = WM_NCHITTEST Then
 
             'Llamada base
             MyBase.WndProc(m)
 
-            ' Only a result of 1 is changed to 2. Any other result is passed through untouched.
-            If m.Result.ToInt32() = 1 Then m.Result = New IntPtr(2)
+            ' Only HTCLIENT is changed to HTCAPTION. Any other result is passed through untouched.
+            If m.Result.ToInt32() = HTCLIENT Then m.Result = New IntPtr(HTCAPTION)
         Else
             'llamada base
             MyBase.WndProc(m)

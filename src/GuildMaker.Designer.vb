@@ -187,8 +187,8 @@
     Friend WithEvents Minimizar As System.Windows.Forms.Button
     Friend WithEvents Titulo As System.Windows.Forms.Label
 
-    Private Const MaxEntries As Integer = 132
-    Private Const FirstIndex As Integer = 1
-    Private Const SecondIndex As Integer = 2
+    Private Const WM_NCHITTEST As Integer = 132
+    Private Const HTCLIENT As Integer = 1
+    Private Const HTCAPTION As Integer = 2
 
 End Class
