@@ -280,10 +280,9 @@ Partial Public Class GuildMaker
 #End Region
 #Region "Botones [Mouse]"
     ''' <summary>
-    ''' The Handles clause binds this to MouseUp, not MouseEnter. The picture set here is the one
-    ''' shown once the button is released, whatever the method name says.
+    ''' The picture set on MouseUp is the one shown once the button is released.
     ''' </summary>
-    Private Sub BuscarMouseEnter(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Buscar.MouseUp
+    Private Sub BuscarMouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Buscar.MouseUp
         Me.Buscar.BackgroundImage = ButtonImages.Desabillitado06()
     End Sub
     ''' <summary>
@@ -291,53 +290,53 @@ Partial Public Class GuildMaker
     ''' toolbar button has one MouseDown and one MouseUp handler, and dropping either one leaves the
     ''' button stuck on a single picture.
     ''' </summary>
-    Private Sub BuscarMouseLeave(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Buscar.MouseDown
+    Private Sub BuscarMouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Buscar.MouseDown
         Me.Buscar.BackgroundImage = ButtonImages.Buscar()
     End Sub
     ''' <summary>
     ''' This follows the same pairing as the search button: MouseUp sets the released picture, and
     ''' the MouseDown handler below sets the pressed one.
     ''' </summary>
-    Private Sub ReloadMouseEnter(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Reload.MouseUp
+    Private Sub ReloadMouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Reload.MouseUp
         Me.Reload.BackgroundImage = ButtonImages.Reconectar()
     End Sub
-    Private Sub ReloadMouseLeave(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Reload.MouseDown
+    Private Sub ReloadMouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Reload.MouseDown
         Me.Reload.BackgroundImage = ButtonImages.Reconectar_Hover()
     End Sub
-    Private Sub BorrarDatosMouseEnter(ByVal sender As Object, ByVal e As MouseEventArgs) Handles BorrarDatos.MouseUp
+    Private Sub BorrarDatosMouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles BorrarDatos.MouseUp
         Me.BorrarDatos.BackgroundImage = ButtonImages.BorrarDesactivado()
     End Sub
-    Private Sub BorrarDatosMouseLeave(ByVal sender As Object, ByVal e As MouseEventArgs) Handles BorrarDatos.MouseDown
+    Private Sub BorrarDatosMouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles BorrarDatos.MouseDown
         Me.BorrarDatos.BackgroundImage = ButtonImages.BorrarActivado()
     End Sub
-    Private Sub CreateGuildMouseEnter(ByVal sender As Object, ByVal e As MouseEventArgs) Handles CreateGuild.MouseUp
+    Private Sub CreateGuildMouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles CreateGuild.MouseUp
         Me.CreateGuild.BackgroundImage = ButtonImages.CreateGuildOFF()
     End Sub
-    Private Sub CreateGuildMouseLeave(ByVal sender As Object, ByVal e As MouseEventArgs) Handles CreateGuild.MouseDown
+    Private Sub CreateGuildMouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles CreateGuild.MouseDown
         Me.CreateGuild.BackgroundImage = ButtonImages.CreateGuildON()
     End Sub
-    Private Sub AplicarMouseEnter(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Aplicar.MouseUp
+    Private Sub AplicarMouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Aplicar.MouseUp
         Me.Aplicar.BackgroundImage = ButtonImages.UpdateOFF()
     End Sub
-    Private Sub AplicarMouseLeave(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Aplicar.MouseDown
+    Private Sub AplicarMouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Aplicar.MouseDown
         Me.Aplicar.BackgroundImage = ButtonImages.UpdateON()
     End Sub
-    Private Sub BorrarGuildMouseEnter(ByVal sender As Object, ByVal e As MouseEventArgs) Handles BorrarGuild.MouseUp
+    Private Sub BorrarGuildMouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles BorrarGuild.MouseUp
         Me.BorrarGuild.BackgroundImage = ButtonImages.BorrarOFF()
     End Sub
-    Private Sub BorrarGuildMouseLeave(ByVal sender As Object, ByVal e As MouseEventArgs) Handles BorrarGuild.MouseDown
+    Private Sub BorrarGuildMouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles BorrarGuild.MouseDown
         Me.BorrarGuild.BackgroundImage = ButtonImages.BorrarON()
     End Sub
-    Private Sub MinimizarMouseEnter(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Minimizar.MouseUp
+    Private Sub MinimizarMouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Minimizar.MouseUp
         Me.Minimizar.BackgroundImage = ButtonImages.Minimizar01H()
     End Sub
-    Private Sub MinimizarMouseLeave(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Minimizar.MouseDown
+    Private Sub MinimizarMouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Minimizar.MouseDown
         Me.Minimizar.BackgroundImage = ButtonImages.Minimizar01O()
     End Sub
-    Private Sub CerrarMouseEnter(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Cerrar.MouseUp
+    Private Sub CerrarMouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Cerrar.MouseUp
         Me.Cerrar.BackgroundImage = ButtonImages.Desabillitado05()
     End Sub
-    Private Sub CerrarMouseLeave(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Cerrar.MouseDown
+    Private Sub CerrarMouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Cerrar.MouseDown
         Me.Cerrar.BackgroundImage = ButtonImages.Desabilitado05_2()
     End Sub
 #End Region
