@@ -619,7 +619,7 @@ Partial Public Class GuildMaker
     ''' <summary>
     ''' Does the same reload as choosing a character, starting from the current Personajes index.
     ''' </summary>
-    Private Sub SyncGuildSelection(ByVal sender As Object, ByVal e As EventArgs) Handles Reload.Click
+    Private Sub ReloadGuild(ByVal sender As Object, ByVal e As EventArgs) Handles Reload.Click
         Guilds.SelectedIndex = Personajes.SelectedIndex
 
         NameGuild.Text = Guilds.SelectedItem
@@ -649,7 +649,7 @@ Partial Public Class GuildMaker
     ''' loses 1 for each that fails. A failure in the first step leaves the method at once. After
     ''' that, 3 means all three steps worked and 1 means exactly one of the last two failed.
     ''' </summary>
-    Private Sub SaveGuildMarks(ByVal sender As Object, ByVal e As EventArgs) Handles Aplicar.Click
+    Private Sub SaveGuild(ByVal sender As Object, ByVal e As EventArgs) Handles Aplicar.Click
 
         Dim GM43 As Integer
 

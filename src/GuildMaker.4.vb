@@ -55,7 +55,7 @@ Partial Public Class GuildMaker
 
     End Sub
 
-    Private Sub HandleNoOp(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BorrarDatos.Click
+    Private Sub BorrarDatos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BorrarDatos.Click
 
     End Sub
 
@@ -243,7 +243,7 @@ Partial Public Class GuildMaker
     ''' Selects a guild by name, a guild by its master's character name, or both. When both boxes
     ''' are filled, the character lookup runs last and decides the selection.
     ''' </summary>
-    Private Sub SearchGuildByCharacter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buscar.Click
+    Private Sub SearchGuild(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buscar.Click
         If GuildSearch.Text.Length > 0 Then
 
             ' Selects by the typed text as it stands, with no database lookup.

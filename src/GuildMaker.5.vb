@@ -349,18 +349,18 @@ Partial Public Class GuildMaker
         Select Case Asc(e.KeyChar)
             ' The key event's own sender and arguments are passed to the search, so sender is this
             ' text box and e is a KeyPressEventArgs, not a button click.
-            Case 13 : SearchGuildByCharacter(sender, e)
+            Case 13 : SearchGuild(sender, e)
         End Select
     End Sub
     ''' <summary>
-    ''' Enter here makes the same SearchGuildByCharacter call as the character box, so both boxes
-    ''' lead into one search routine.
+    ''' Enter here makes the same SearchGuild call as the character box, so both boxes lead into one
+    ''' search routine.
     ''' </summary>
     Private Sub GuildSearch_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles GuildSearch.KeyPress
         Select Case Asc(e.KeyChar)
             ' This uses the same test as the character box: 13 is Enter. e.Handled is left
             ' unchanged, so the text box still receives the key after the search runs.
-            Case 13 : SearchGuildByCharacter(sender, e)
+            Case 13 : SearchGuild(sender, e)
         End Select
     End Sub
 

@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 
 ''' <summary>
 ''' Writes the ally and rival chosen in the window on a connection of its own, since the shared
-''' Command may still hold an open reader when SaveGuildMarks calls it.
+''' Command may still hold an open reader when SaveGuild calls it.
 ''' </summary>
 Module TransactionHelpers
     Private Conexion As SqlConnection
