@@ -645,17 +645,17 @@ Partial Public Class GuildMaker
     End Sub
 
     ''' <summary>
-    ''' Saves the notice and score, then the marks. GM43 gains 1 for each step that succeeds and
+    ''' Saves the notice and score, then the marks. StepsOk gains 1 for each step that succeeds and
     ''' loses 1 for each that fails. A failure in the first step leaves the method at once. After
     ''' that, 3 means all three steps worked and 1 means exactly one of the last two failed.
     ''' </summary>
     Private Sub SaveGuild(ByVal sender As Object, ByVal e As EventArgs) Handles Aplicar.Click
 
-        Dim GM43 As Integer
+        Dim StepsOk As Integer
 
-        GM43 = 0
+        StepsOk = 0
 
-        'GM43 ***********************************************************************************
+        'StepsOk ********************************************************************************
 
         DatabaseGate.ConexionSql()
 
@@ -672,9 +672,9 @@ Partial Public Class GuildMaker
             DatabaseContext.Command.Parameters.AddWithValue("@score", Puntos.Text)
             DatabaseContext.Command.Parameters.AddWithValue("@name", NameGuild.Text)
             DatabaseContext.Command.ExecuteReader()
-            GM43 = GM43 + 1
+            StepsOk = StepsOk + 1
         Catch ex As Exception
-            GM43 = GM43 - 1
+            StepsOk = StepsOk - 1
             MsgBox(ex.Message)
             DatabaseGate.DesconexionSql()
             Exit Sub
@@ -683,9 +683,9 @@ Partial Public Class GuildMaker
         Try
             TransactionHelpers.ConectarBBDD()
             TransactionHelpers.ActualizarBBDD()
-            GM43 = GM43 + 1
+            StepsOk = StepsOk + 1
         Catch ex As Exception
-            GM43 = GM43 - 1
+            StepsOk = StepsOk - 1
             MsgBox(ex.Message)
         End Try
 
@@ -712,21 +712,21 @@ Partial Public Class GuildMaker
             cmd1.Dispose()
 
             cmd0.Dispose()
-            GM43 = GM43 + 1
+            StepsOk = StepsOk + 1
 
         Catch ex As Exception
-            GM43 = GM43 - 1
+            StepsOk = StepsOk - 1
             MsgBox(ex.Message)
         End Try
 
         DatabaseGate.DesconexionSql()
 
-        ' With both later steps failing, GM43 ends at -1 and neither message is shown.
-        If GM43 = 1 Then
+        ' With both later steps failing, StepsOk ends at -1 and neither message is shown.
+        If StepsOk = 1 Then
             MsgBox("!! MARK ERROR !!")
         End If
 
-        If GM43 = 3 Then
+        If StepsOk = 3 Then
             MsgBox("!! ALL OK !!")
             ResetMK()
             CargarGuilds()
@@ -737,16 +737,16 @@ Partial Public Class GuildMaker
 
     ''' <summary>
     ''' Creates a guild in three stages: a name check, the create procedure with master status, and
-    ''' the marks. GM36 = 1 blocks creation. GM37 counts the successful stages, so 2 means
+    ''' the marks. NameTaken = 1 blocks creation. StagesOk counts the successful stages, so 2 means
     ''' everything succeeded.
     ''' </summary>
     Private Sub CreateGuildClick(ByVal sender As Object, ByVal e As EventArgs) Handles CreateGuild.Click
 
-        Dim GM36 As Integer
-        Dim GM37 As Integer
+        Dim NameTaken As Integer
+        Dim StagesOk As Integer
 
-        GM36 = 0
-        GM37 = 0
+        NameTaken = 0
+        StagesOk = 0
 
         ' An empty guild name never reaches the database.
         If Me.GuildName.Text.Length > 0 Then
@@ -764,7 +764,7 @@ Partial Public Class GuildMaker
                 DatabaseContext.Reader = DatabaseContext.Command.ExecuteReader()
                 While DatabaseContext.Reader.Read()
                     If DatabaseContext.Reader("G_Name").ToString().ToUpper = GuildName.Text.ToUpper Then
-                        GM36 = 1
+                        NameTaken = 1
                     End If
                 End While
                 DatabaseContext.Reader.Close()
@@ -772,11 +772,11 @@ Partial Public Class GuildMaker
                 MsgBox(ex.Message)
                 ' If the name check fails, the guild is treated as a duplicate, so nothing is
                 ' created.
-                GM36 = 1
+                NameTaken = 1
             End Try
             DatabaseGate.DesconexionSql()
 
-            If GM36 <> 1 Then
+            If NameTaken <> 1 Then
 
                 '     CREAR EN SERVER
 
@@ -809,7 +809,7 @@ Partial Public Class GuildMaker
                     ' Any failure in creating the guild or setting the master closes the connection
                     ' and leaves the method before the marks are written.
                     DatabaseContext.Command.ExecuteReader()
-                    GM37 = GM37 + 1
+                    StagesOk = StagesOk + 1
                 Catch ex As Exception
                     MsgBox(ex.Message)
                     DatabaseGate.DesconexionSql()
@@ -817,7 +817,7 @@ Partial Public Class GuildMaker
                 End Try
                 DatabaseGate.DesconexionSql()
 
-                If GM36 <> 1 Then
+                If NameTaken <> 1 Then
                     DatabaseGate.ConexionSql()
                     DatabaseContext.Connection.Open()
                     ' Marks are written only after the guild exists, under the name typed in
@@ -836,22 +836,22 @@ Partial Public Class GuildMaker
                         cmd1.ExecuteNonQuery()
                         cmd1.Dispose()
                         cmd0.Dispose()
-                        GM37 = GM37 + 1
+                        StagesOk = StagesOk + 1
 
                     Catch ex As Exception
-                        ' A failure here takes GM37 from 1 to 0, so no success message appears.
-                        GM37 = GM37 - 1
+                        ' A failure here takes StagesOk from 1 to 0, so no success message appears.
+                        StagesOk = StagesOk - 1
                         MsgBox(ex.Message)
                     End Try
                     DatabaseGate.DesconexionSql()
                 End If
 
 
-                If GM37 = 1 Then
+                If StagesOk = 1 Then
                     MsgBox("!! MARK ERROR !!")
                 End If
 
-                If GM37 = 2 Then
+                If StagesOk = 2 Then
                     MsgBox("!! ALL OK !!")
                     ResetMK()
                     CargarGuilds()
