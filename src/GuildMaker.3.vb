@@ -698,8 +698,6 @@ Partial Public Class GuildMaker
         ClientHelpers.ConvertirMARCS(marks)
 
         Try
-            Dim cmd0 As New SqlClient.SqlCommand()
-
             Dim cmd1 As New SqlClient.SqlCommand("MMK_GuildMaker", DatabaseContext.Connection) With {
                 .CommandType = CommandType.StoredProcedure
             }
@@ -710,8 +708,6 @@ Partial Public Class GuildMaker
 
             cmd1.ExecuteNonQuery()
             cmd1.Dispose()
-
-            cmd0.Dispose()
             StepsOk = StepsOk + 1
 
         Catch ex As Exception
@@ -784,7 +780,6 @@ Partial Public Class GuildMaker
                 DatabaseContext.Connection.Open()
 
                 Try
-                    Dim cmd0 As New SqlClient.SqlCommand()
                     Dim cmd1 As New SqlClient.SqlCommand("WZ_GuildCreate", DatabaseContext.Connection) With {
                         .CommandType = CommandType.StoredProcedure
                     }
@@ -798,7 +793,6 @@ Partial Public Class GuildMaker
 
                     cmd1.ExecuteNonQuery()
                     cmd1.Dispose()
-                    cmd0.Dispose()
 
                     DatabaseContext.Command.Connection = DatabaseContext.Connection
                     ' Status 128 marks the master. It is the value that GL1 stands for and that
@@ -825,7 +819,6 @@ Partial Public Class GuildMaker
                     ClientHelpers.ConvertirMARCS(MARCK(1))
                     Try
 
-                        Dim cmd0 As New SqlClient.SqlCommand()
                         Dim cmd1 As New SqlClient.SqlCommand("MMK_GuildMaker", DatabaseContext.Connection) With {
                             .CommandType = CommandType.StoredProcedure
                         }
@@ -835,7 +828,6 @@ Partial Public Class GuildMaker
 
                         cmd1.ExecuteNonQuery()
                         cmd1.Dispose()
-                        cmd0.Dispose()
                         StagesOk = StagesOk + 1
 
                     Catch ex As Exception

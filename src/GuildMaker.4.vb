@@ -19,7 +19,6 @@ Partial Public Class GuildMaker
             DatabaseContext.sqlConnection1.Open()
 
             Try
-                Dim cmd As New SqlCommand()
                 Dim setguilddelete As New SqlCommand("WZ_SetGuildDelete", DatabaseContext.sqlConnection1)
 
                 setguilddelete.CommandType = CommandType.StoredProcedure
@@ -35,7 +34,6 @@ Partial Public Class GuildMaker
 
                 setguilddelete.ExecuteNonQuery()
                 setguilddelete.Dispose()
-                cmd.Dispose()
             Catch ex As Exception
                 MsgBox(ex.Message)
                 ' Returning here skips ResetMK and CargarGuilds. After a failed delete the form
