@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 
 ''' <summary>
 ''' Points the shared connections of DatabaseContext at the server named in Config.ini and closes
-''' them: ConexionSql/DesconexionSql for Connection, SqlConnection5/SqlConnection6 for sqlConnection1,
+''' them: ConexionSql/DesconexionSql for Connection, ConexionSql1/DesconexionSql1 for sqlConnection1,
 ''' AbrirConex/CerrarConex for sqlConnection_1. The callers open the connection themselves.
 ''' </summary>
 Module DatabaseGate
@@ -32,11 +32,11 @@ Module DatabaseGate
         DatabaseContext.Connection.Close()
     End Sub
 
-    Public Sub SqlConnection5()
+    Public Sub ConexionSql1()
         Apuntar(DatabaseContext.sqlConnection1)
     End Sub
 
-    Public Sub SqlConnection6()
+    Public Sub DesconexionSql1()
         DatabaseContext.sqlConnection1.Close()
     End Sub
 

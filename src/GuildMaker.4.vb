@@ -13,9 +13,9 @@ Partial Public Class GuildMaker
         ' Any answer other than Yes leaves the database and the form untouched.
         If (MsgBox("!!!!! Delete This Guild !!!!!", vbYesNo, "!!DELETE GUILD!!")) = vbYes Then
 
-            ' SqlConnection5 must run before sqlConnection1 is opened, and SqlConnection6 after
+            ' ConexionSql1 must run before sqlConnection1 is opened, and DesconexionSql1 after
             ' the work is done. Every database step in this form keeps that order.
-            DatabaseGate.SqlConnection5()
+            DatabaseGate.ConexionSql1()
             DatabaseContext.sqlConnection1.Open()
 
             Try
@@ -38,11 +38,11 @@ Partial Public Class GuildMaker
                 MsgBox(ex.Message)
                 ' Returning here skips ResetMK and CargarGuilds. After a failed delete the form
                 ' keeps showing the old data.
-                DatabaseGate.SqlConnection6()
+                DatabaseGate.DesconexionSql1()
                 Exit Sub
             End Try
 
-            DatabaseGate.SqlConnection6()
+            DatabaseGate.DesconexionSql1()
 
             ' ResetMK runs before CargarGuilds, so the emblem is cleared before the list is
             ' rebuilt without the deleted guild.
@@ -106,7 +106,7 @@ Partial Public Class GuildMaker
 
         Try
 
-            DatabaseGate.SqlConnection5()
+            DatabaseGate.ConexionSql1()
 
             DatabaseContext.sqlConnection1.Open()
             DatabaseContext.sqlCommand1.Connection = DatabaseContext.sqlConnection1
@@ -126,7 +126,7 @@ Partial Public Class GuildMaker
         End Try
 
         ' This runs whether or not the update succeeded, because the Catch does not return.
-        DatabaseGate.SqlConnection6()
+        DatabaseGate.DesconexionSql1()
 
     End Sub
 
@@ -140,7 +140,7 @@ Partial Public Class GuildMaker
 
         Try
 
-            DatabaseGate.SqlConnection5()
+            DatabaseGate.ConexionSql1()
 
             DatabaseContext.sqlConnection1.Open()
             DatabaseContext.sqlCommand1.Connection = DatabaseContext.sqlConnection1
@@ -155,7 +155,7 @@ Partial Public Class GuildMaker
 
         End Try
 
-        DatabaseGate.SqlConnection6()
+        DatabaseGate.DesconexionSql1()
 
     End Sub
 
@@ -169,7 +169,7 @@ Partial Public Class GuildMaker
 
         Try
 
-            DatabaseGate.SqlConnection5()
+            DatabaseGate.ConexionSql1()
 
             DatabaseContext.sqlConnection1.Open()
             DatabaseContext.sqlCommand1.Connection = DatabaseContext.sqlConnection1
@@ -184,7 +184,7 @@ Partial Public Class GuildMaker
 
         End Try
 
-        DatabaseGate.SqlConnection6()
+        DatabaseGate.DesconexionSql1()
 
     End Sub
 
@@ -198,7 +198,7 @@ Partial Public Class GuildMaker
 
         Try
 
-            DatabaseGate.SqlConnection5()
+            DatabaseGate.ConexionSql1()
 
             DatabaseContext.sqlConnection1.Open()
             DatabaseContext.sqlCommand1.Connection = DatabaseContext.sqlConnection1
@@ -213,7 +213,7 @@ Partial Public Class GuildMaker
 
         End Try
 
-        DatabaseGate.SqlConnection6()
+        DatabaseGate.DesconexionSql1()
 
     End Sub
 
@@ -253,7 +253,7 @@ Partial Public Class GuildMaker
         ' user typed.
         If PersonajeSearch.Text.Length > 0 Then
 
-            DatabaseGate.SqlConnection5()
+            DatabaseGate.ConexionSql1()
 
             Try
 
@@ -278,7 +278,7 @@ Partial Public Class GuildMaker
 
             End Try
 
-            DatabaseGate.SqlConnection6()
+            DatabaseGate.DesconexionSql1()
 
             ' Both lists are selected even when the query failed, using whatever GuildSearch and
             ' PersonajeSearch hold at this point.
