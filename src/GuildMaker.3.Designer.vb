@@ -1,4 +1,0 @@
-Partial Class GuildMaker
-    Inherits System.Windows.Forms.Form
-
-End Class
